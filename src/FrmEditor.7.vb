@@ -23,7 +23,7 @@ Partial Public Class FrmEditor
         Dim SchString As String
         ' The first two characters of the filter choice are the column number. A non-numeric
         ' prefix raises an error before any row is scanned.
-        Filter = CInt(Left(ComboBox_MOBFilter.Text, 2))
+        Filter = CInt(Microsoft.VisualBasic.Left(ComboBox_MOBFilter.Text, 2))
         SchString = UCase(TextBox_MOBFilter.Text)
         ' In the 56-column layout every column from 3 on sits one lower than in the 57-column
         ' layout. The number is shifted up to pick the case, then shifted back inside each case to
@@ -134,7 +134,7 @@ INITerr:
         Dim x As Integer
         Dim Filter As Integer   '过滤列
         Dim SchString As String
-        Filter = CInt(Left(ComboBox_MOBSKFilter.Text, 2))
+        Filter = CInt(Microsoft.VisualBasic.Left(ComboBox_MOBSKFilter.Text, 2))
         SchString = UCase(TextBox_MOBSKFilter.Text)
         Select Case Filter
             Case 0 '英文名
@@ -186,7 +186,7 @@ INITerr:
         Else
             ' A "**" choice searches by dropped item instead of by a column, and passes the raw
             ' text.
-            If Left(ComboBox_MOBFilter.Text, 2) = "**" Then
+            If Microsoft.VisualBasic.Left(ComboBox_MOBFilter.Text, 2) = "**" Then
                 Call ViewDropMob(DBMob, DBMobEx, PointMob, TextBox_MOBFilter.Text)
                 Call ViewDropMob(DBMob2, DBMobEx2, PointMob2, TextBox_MOBFilter.Text)
             Else
@@ -296,7 +296,7 @@ INITerr:
 
         ' Read only after confirmation. A prefix that is neither numeric nor "**" raises an error
         ' before any row is written.
-        IN2 = Left(ComboBox_ITEMObject.Text, 2)
+        IN2 = Microsoft.VisualBasic.Left(ComboBox_ITEMObject.Text, 2)
         If IN2 = "**" Then
             For x = 0 To ListBox_Item.SelectedItems.Count - 1
                 ItemPoint = ListBox_Item.SelectedIndices(x) + 1
@@ -313,7 +313,7 @@ INITerr:
                 SaveMobSum = SaveMobSum + 1
             Next
         Else
-            y = CInt(Left(ComboBox_ITEMObject.Text, 2))
+            y = CInt(Microsoft.VisualBasic.Left(ComboBox_ITEMObject.Text, 2))
             For x = 0 To ListBox_Item.SelectedItems.Count - 1
                 ItemPoint = ListBox_Item.SelectedIndices(x) + 1
                 If ItemPoint > PointItem.DBSum Then

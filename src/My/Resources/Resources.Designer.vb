@@ -44,5 +44,15 @@ Namespace My.Resources
                 resourceCulture = value
             End Set
         End Property
+
+        '''<summary>
+        '''  查找 System.Drawing.Icon 类型的本地化资源，类似于 (图标)。
+        '''</summary>
+        Friend ReadOnly Property EditorICO() As Global.System.Drawing.Icon
+            Get
+                Dim obj As Object = ResourceManager.GetObject("EditorICO", resourceCulture)
+                Return CType(obj, Global.System.Drawing.Icon)
+            End Get
+        End Property
     End Module
 End Namespace
