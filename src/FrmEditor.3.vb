@@ -29,10 +29,10 @@ Partial Public Class FrmEditor
         If Me.RadioDelete1.Checked Then
             DeleteSub = 1
         End If
-        If Me.RadioDelete1.Checked Then
+        If Me.RadioDelete2.Checked Then
             DeleteSub = 2
         End If
-        If Me.RadioDelete1.Checked Then
+        If Me.RadioDelete3.Checked Then
             DeleteSub = 3
         End If
 

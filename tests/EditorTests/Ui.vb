@@ -54,7 +54,8 @@ Public Module Ui
 
     ''' <summary>
     ''' Queues the answers to the next modal windows: a MsgBoxResult for a message box (one that
-    ''' finds no answer gets OK), a path for a file or folder dialog, Nothing to cancel a dialog.
+    ''' finds no answer gets OK), a path for a file or folder dialog ("" takes the name it shows),
+    ''' Nothing to cancel a dialog.
     ''' </summary>
     Public Sub Reply(ParamArray replies() As Object)
         For Each r In replies
@@ -78,7 +79,7 @@ Public Module Ui
                         owner.GetType().GetField("selectedPath", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(owner, r)
                         CType(Field(owner, "okButton"), Button).PerformClick()
                     Else
-                        CType(Field(owner, "fileNameComboBox"), ComboBox).Text = CStr(r)
+                        If CStr(r) <> "" Then CType(Field(owner, "fileNameComboBox"), ComboBox).Text = CStr(r)
                         CType(Field(owner, "openSaveButton"), Button).PerformClick()
                     End If
             End Select
@@ -102,6 +103,25 @@ Public Module Ui
             Application.DoEvents()
         End If
         Return f
+    End Function
+
+    ''' <summary>
+    ''' Closes the main window, answering its question with Yes, and starts a new one, which loads
+    ''' Config.dat from the program's folder as the program's start does.
+    ''' </summary>
+    Public Function Restart() As Global.Editor.FrmEditor
+        Dim f = Global.Editor.My.MyProject.Forms.FrmEditor
+        If f.Visible Then
+            Reply(MsgBoxResult.Yes)
+            f.Close()
+            Application.DoEvents()
+        End If
+        Return MainForm()
+    End Function
+
+    ''' <summary>The program's folder, where it writes Config.dat, mobcfg.dat and BakMobs.txt.</summary>
+    Public Function ProgramFile(name As String) As String
+        Return Path.Combine(Path.GetDirectoryName(GetType(Global.Editor.FrmEditor).Assembly.Location), name)
     End Function
 
     ''' <summary>Raises a control's Click, MouseClick or MouseDoubleClick as a user's mouse does.</summary>
