@@ -303,6 +303,11 @@ Err_:
             ' the append give 100 + 21 - 1 = 120, the last list entry.
             PointTemp = DBItemEx.DBARows + DBItemEx2.DBARows - 1
         End If
+        ' The description slots follow the row numbers: they grow with the table, and a row added
+        ' to item_db moves the item_db2 slots up by one.
+        DBdescRows = DBItemEx.DBRows + DBItemEx2.DBRows
+        ReDim Preserve DBdesc(DBdescRows)
+        If TempValue = 1 Then Array.Copy(DBdesc, DBItemEx.DBRows, DBdesc, DBItemEx.DBRows + 1, DBItemEx2.DBRows) : DBdesc(DBItemEx.DBRows) = ""
 
         ListBox_Item.Items.Clear()
         ViewItemList(DBItem, DBItemEx, PointItem)

@@ -221,6 +221,7 @@ Err_Handle:
                 Loop
                 '-----------------------------------------------
                 IntLen = CInt("&H" & Mid(FrmEditor.TextBox_ITEMJob.Text, 3, 4))
+                inti = 17
                 Do While Not IntLen = 0
                     If IntLen Mod 2 = 1 Then
                         Select Case inti
