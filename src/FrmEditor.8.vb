@@ -4,8 +4,8 @@ Partial Public Class FrmEditor
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Copies the 18 skill text boxes into columns 0 to 17 of row DBIndex, in the table's column
-    ''' order. The row's ColString must hold at least 18 entries. Otherwise the error message shows
+    ''' Copies the 19 skill text boxes into columns 0 to 18 of row DBIndex, in the table's column
+    ''' order. The row's ColString must hold at least 19 entries. Otherwise the error message shows
     ''' the row's RowString.
     ''' </summary>
     Private Sub TextBoxToMemory_MobSk(ByRef DBObjName() As DBName, ByVal DBIndex As Integer)
@@ -29,6 +29,7 @@ Partial Public Class FrmEditor
         DBObjName(DBIndex).ColString(15) = TextBox_MOBSKval4.Text
         DBObjName(DBIndex).ColString(16) = TextBox_MOBSKval5.Text
         DBObjName(DBIndex).ColString(17) = TextBox_MOBSKemotion.Text
+        DBObjName(DBIndex).ColString(18) = TextBox_MOBSTakll.Text
 
         Exit Sub
 Err_:
