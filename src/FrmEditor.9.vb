@@ -528,8 +528,9 @@ err_handle:
 
         Temp2 = DBMobText(PointMobFile).RowString(PointMobInfo.ColIndex(Var))
         ' The search starts at the current caret and matches whole words only, so an identical
-        ' line elsewhere may be selected instead.
-        RichTextBox_Mobster.Find(Temp2, RichTextBox_Mobster.SelectionStart, RichTextBoxFinds.WholeWord)
+        ' line elsewhere may be selected instead. Find gives the position and Select marks the line
+        ' there, as Mono's Find does not select.
+        RichTextBox_Mobster.Select(RichTextBox_Mobster.Find(Temp2, RichTextBox_Mobster.SelectionStart, RichTextBoxFinds.WholeWord), Len(Temp2))
 
         RichTextBox_Mobster.Visible = True
         ListBox_Mobster.Visible = False
@@ -551,11 +552,11 @@ err_handle:
         Dir = My.Application.Info.DirectoryPath
         Dir = Dir & IIf(Microsoft.VisualBasic.Right(Dir, 1) = "\", "", "\")
         ' The text is round-tripped through BakMobs.txt in the program folder to split it into
-        ' lines. The file is overwritten on every update.
-        RichTextBox_Mobster.SaveFile(Dir + "BakMobs.txt", System.Windows.Forms.RichTextBoxStreamType.PlainText)
+        ' lines. The file is overwritten on every update, in UTF-16 so that no character is lost.
+        RichTextBox_Mobster.SaveFile(Dir + "BakMobs.txt", System.Windows.Forms.RichTextBoxStreamType.UnicodePlainText)
 
         'RichText con -> dat text
-        In1 = My.Computer.FileSystem.OpenTextFileReader(Dir + "BakMobs.txt", System.Text.Encoding.Default)
+        In1 = My.Computer.FileSystem.OpenTextFileReader(Dir + "BakMobs.txt", System.Text.Encoding.Unicode)
 
         ' The rows are rebuilt from 1, and slot 0 stays unused.
         DBMobText(PointMobFile).RowString = Nothing
