@@ -36,6 +36,10 @@ Partial Public Class FrmEditor
             DeleteSub = 3
         End If
 
+        ' Every table starts empty, so that one whose file is gone keeps no rows of an earlier load.
+        DBItemEx = Nothing : DBItemEx2 = Nothing : DBMobEx = Nothing : DBMobEx2 = Nothing : DBMobSkEx = Nothing : DBMobSkEx2 = Nothing
+        PointItem = Nothing : PointItem2 = Nothing : PointMob = Nothing : PointMob2 = Nothing : PointMobSk = Nothing : PointMobSk2 = Nothing
+
         ' The paths are copied as typed, with no check here that they exist. An empty text box
         ' gives an empty DBPath.
         DBItemEx.DBPath = Me.TextBox_ITEMDb.Text

@@ -268,15 +268,15 @@ Err_:
             Exit Sub
         ElseIf TempValue = 3 Then
             TempValue = MsgBox("按'YES'将数据添加到：'Item_db',按'NO'添加到：'Item_db2',或者取消操作！ ", MsgBoxStyle.YesNoCancel, "提示")
+            If TempValue = MsgBoxResult.Cancel Then Exit Sub
         End If
 
-        ' The Yes and No answers are mapped back onto 1 (main) and 2 (secondary).
+        ' The Yes and No answers are mapped back onto 1 (main) and 2 (secondary). Cancel is
+        ' handled where it is answered, as its value 2 is also the flag of the secondary file alone.
         If TempValue = MsgBoxResult.Yes Then
             TempValue = 1
         ElseIf TempValue = MsgBoxResult.No Then
             TempValue = 2
-        ElseIf TempValue = MsgBoxResult.Cancel Then
-            Exit Sub
         End If
 
         If TempValue = 1 Then
@@ -332,14 +332,13 @@ Err_:
             Exit Sub
         ElseIf TempValue = 3 Then
             TempValue = MsgBox("按'YES'将数据添加到：'mob_db',按'NO'添加到：'mob_db2',或者取消操作！ ", MsgBoxStyle.YesNoCancel, "提示")
+            If TempValue = MsgBoxResult.Cancel Then Exit Sub
         End If
 
         If TempValue = MsgBoxResult.Yes Then
             TempValue = 1
         ElseIf TempValue = MsgBoxResult.No Then
             TempValue = 2
-        ElseIf TempValue = MsgBoxResult.Cancel Then
-            Exit Sub
         End If
 
         If TempValue = 1 Then
@@ -386,14 +385,13 @@ Err_:
             Exit Sub
         ElseIf TempValue = 3 Then
             TempValue = MsgBox("按'YES'将数据添加到：'mob_skill_db',按'NO'添加到：'mob_Skill_db2',或者取消操作！ ", MsgBoxStyle.YesNoCancel, "提示")
+            If TempValue = MsgBoxResult.Cancel Then Exit Sub
         End If
 
         If TempValue = MsgBoxResult.Yes Then
             TempValue = 1
         ElseIf TempValue = MsgBoxResult.No Then
             TempValue = 2
-        ElseIf TempValue = MsgBoxResult.Cancel Then
-            Exit Sub
         End If
 
         If TempValue = 1 Then

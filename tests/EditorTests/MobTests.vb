@@ -98,6 +98,10 @@ Public Class MobTests
                 Dim changed = Mob(58, "1002", "新波利", "909", "6000")
                 Assert.Equal({changed, "～待定～,～待定～,～待定～,～待定～" & changed.Substring("1002,M_1002,新波利,I_1002".Length)}, ReadTable(mobs))
                 Assert.Equal({drops}, ReadTable(mobs2))
+
+                Apply(1, mob2:=mobs2)
+                Click(f.Button_MOBAppend)
+                Assert.Equal({"1113|土波利", "～待定～|～待定～"}, Lines(f.ListBox_Mob))
             End Sub)
     End Sub
 
@@ -261,6 +265,11 @@ Public Class MobTests
                 Dim changed = Skill1.Replace("说话", "问候").Replace("你好", "再见")
                 Assert.Equal({changed, "//" & Skill2}, ReadTable(skills))
                 Assert.Equal({Skill3, "～待定～,～待定～,～待定～" & changed.Substring(changed.IndexOf(",197,"))}, ReadTable(skills2))
+
+                Apply(1, skill2:=skills2)
+                Click(f.Button_MOBSKAppend)
+                Assert.Equal(3, f.ListBox_MobSk.Items.Count)
+                Assert.Equal(2, f.ListBox_MobSk.SelectedIndex)
             End Sub)
     End Sub
 End Class

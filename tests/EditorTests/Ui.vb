@@ -194,26 +194,21 @@ Public Module Ui
         Return String.Join(",", c)
     End Function
 
-    ''' <summary>
-    ''' Sets the option page's layout and table paths and applies them, as a user does. A table left
-    ''' out gets an empty file, so that no rows of an earlier test stay in memory; "" leaves its path
-    ''' blank.
-    ''' </summary>
-    Public Sub Apply(layout As Integer, Optional item As String = Nothing, Optional item2 As String = Nothing, Optional mob As String = Nothing,
-                     Optional mob2 As String = Nothing, Optional skill As String = Nothing, Optional skill2 As String = Nothing)
+    ''' <summary>Sets the option page's layout and table paths and applies them, as a user does.</summary>
+    Public Sub Apply(layout As Integer, Optional item As String = "", Optional item2 As String = "", Optional mob As String = "",
+                     Optional mob2 As String = "", Optional skill As String = "", Optional skill2 As String = "")
         Dim f = MainForm()
         Select Case layout
             Case 1 : f.RadioAthena1.Checked = True
             Case 2 : f.RadioAthena2.Checked = True
             Case 3 : f.RadioAthena3.Checked = True
         End Select
-        Dim empty = Function(p As String) If(p, Table(NewFolder(), "empty.txt"))
-        f.TextBox_ITEMDb.Text = empty(item)
-        f.TextBox_ITEMDb2.Text = empty(item2)
-        f.TextBox_MOBDb.Text = empty(mob)
-        f.TextBox_MOBDb2.Text = empty(mob2)
-        f.TextBox_MOBSKDb.Text = empty(skill)
-        f.TextBox_MOBSKDb2.Text = empty(skill2)
+        f.TextBox_ITEMDb.Text = item
+        f.TextBox_ITEMDb2.Text = item2
+        f.TextBox_MOBDb.Text = mob
+        f.TextBox_MOBDb2.Text = mob2
+        f.TextBox_MOBSKDb.Text = skill
+        f.TextBox_MOBSKDb2.Text = skill2
         Click(f.Button_EnableConfig)
     End Sub
 End Module
