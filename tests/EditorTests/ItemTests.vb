@@ -1,11 +1,4 @@
 Public Class ItemTests
-    ''' <summary>An item row whose column i holds "c" &amp; i, but for the ID and the name.</summary>
-    Private Shared Function Numbered(columns As Integer, id As String, name As String) As String
-        Dim c = Enumerable.Range(0, columns).Select(Function(i) "c" & i).ToArray()
-        c(0) = id : c(2) = name : c(10) = "2"
-        Return String.Join(",", c)
-    End Function
-
     <Fact>
     Public Sub SelectingAnItemFillsItsFieldsByTheLayoutAndListsTheMonstersThatDropIt()
         Run(Sub()
@@ -16,7 +9,7 @@ Public Class ItemTests
                                ({"3", "20", "57", "锁定！", "c12", "c16", "c17", "c18", "c19", "此项无效，就此锁定！"})}
                     Dim d = NewFolder()
                     Dim mobColumns = CInt(c(2))
-                    Apply(CInt(c(0)), item:=Table(d, "item_db.txt", Numbered(CInt(c(1)), "501", "红色药水")),
+                    Apply(CInt(c(0)), item:=Table(d, "item_db.txt", Numbered(CInt(c(1)), "501", "红色药水", "10", "2")),
                           mob:=Table(d, "mob_db.txt", Mob(mobColumns, "1002", "波利", "909", "10", "501", "5000")),
                           mob2:=Table(d, "mob_db2.txt", Mob(mobColumns, "1113", "土波利", "501", "80", "502", "1", "501", "90")))
                     Assert.Equal({"501|红色药水[2]"}, Lines(f.ListBox_Item))
@@ -118,7 +111,7 @@ Public Class ItemTests
                 Dim f = MainForm()
                 ' layout radio, item columns, column of View
                 For Each c In {({1, 22, 18}), ({2, 21, 16}), ({3, 20, 16})}
-                    Dim row = Numbered(c(1), "501", "红色药水")
+                    Dim row = Numbered(c(1), "501", "红色药水", "10", "2")
                     Dim items = Table(NewFolder(), "item_db.txt", row)
                     Apply(c(0), item:=items)
                     f.ListBox_Item.SelectedIndex = 0

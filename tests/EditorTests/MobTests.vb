@@ -1,14 +1,4 @@
 Public Class MobTests
-    ''' <summary>A monster row whose column i holds "c" &amp; i, but for the ID, the name and the given columns.</summary>
-    Private Shared Function Numbered(columns As Integer, id As String, name As String, ParamArray pairs() As String) As String
-        Dim c = Enumerable.Range(0, columns).Select(Function(i) "c" & i).ToArray()
-        c(0) = id : c(2) = name
-        For i = 0 To pairs.Length - 1 Step 2
-            c(CInt(pairs(i))) = pairs(i + 1)
-        Next
-        Return String.Join(",", c)
-    End Function
-
     Private Shared ReadOnly Skill1 As String = "1002,波利@说话,idle,197,1,2000,0,5000,yes,self,always,0,,,,,,,你好"
     Private Shared ReadOnly Skill2 As String = "1113,土波利@治愈,any,28,1,500,0,5000,yes,self,myhpltmaxrate,50,,,,,,,"
     Private Shared ReadOnly Skill3 As String = "1113,土波利@石化,attack,136,5,500,1000,5000,no,target,always,0,1,2,3,4,5,28,"

@@ -170,6 +170,16 @@ Public Module Ui
         Return File.ReadAllLines(p, Text.Encoding.Default)
     End Function
 
+    ''' <summary>A table row whose column i holds "c" &amp; i, but for the ID, the name and the given columns.</summary>
+    Public Function Numbered(columns As Integer, id As String, name As String, ParamArray pairs() As String) As String
+        Dim c = Enumerable.Range(0, columns).Select(Function(i) "c" & i).ToArray()
+        c(0) = id : c(2) = name
+        For i = 0 To pairs.Length - 1 Step 2
+            c(CInt(pairs(i))) = pairs(i + 1)
+        Next
+        Return String.Join(",", c)
+    End Function
+
     ''' <summary>An item row of the given column count (20, 21 or 22).</summary>
     Public Function Item(columns As Integer, id As String, name As String, Optional type As String = "4", Optional slots As String = "") As String
         Dim c = Enumerable.Repeat("", columns).ToArray()
