@@ -289,20 +289,12 @@ Err_:
             DBItem(DBItemEx.DBRows).ColString(0) = "～待定～"
             DBItem(DBItemEx.DBRows).ColString(1) = "～待定～"
             DBItem(DBItemEx.DBRows).ColString(2) = "～待定～"
-            ' The new row is the last of the main table's rows in the list. Example: with 100 main
-            ' rows before the append, DBARows becomes 101 and the new row is at list index 100,
-            ' just ahead of the secondary rows. This holds only if each table shows exactly
-            ' DBARows entries.
-            PointTemp = DBItemEx.DBARows - 1
         Else
             DBAppend(DBItem2, DBItemEx2, ItemStyle)
             TextBoxToMemory_Item(DBItem2, DBItemEx2.DBRows)
             DBItem2(DBItemEx2.DBRows).ColString(0) = "～待定～"
             DBItem2(DBItemEx2.DBRows).ColString(1) = "～待定～"
             DBItem2(DBItemEx2.DBRows).ColString(2) = "～待定～"
-            ' Secondary rows follow all main rows. Example: 100 main and 20 secondary rows before
-            ' the append give 100 + 21 - 1 = 120, the last list entry.
-            PointTemp = DBItemEx.DBARows + DBItemEx2.DBARows - 1
         End If
         ' The description slots follow the row numbers: they grow with the table, and a row added
         ' to item_db moves the item_db2 slots up by one.
@@ -313,6 +305,9 @@ Err_:
         ListBox_Item.Items.Clear()
         ViewItemList(DBItem, DBItemEx, PointItem)
         ViewItemList(DBItem2, DBItemEx2, PointItem2)
+        ' The rebuilt list leaves deleted rows out; the new row is the last entry of its table:
+        ' the last main entry, or the last entry of the list, as secondary rows follow main ones.
+        If TempValue = 1 Then PointTemp = PointItem.DBSum - 1 Else PointTemp = ListBox_Item.Items.Count - 1
         ListBox_Item.SelectedIndex = PointTemp
         SaveItemSum += 1
         Exit Sub
@@ -351,7 +346,6 @@ Err_:
             If MobStyle = 57 Then
                 DBMob(DBMobEx.DBRows).ColString(3) = "～待定～"
             End If
-            PointTemp = DBMobEx.DBARows - 1
         Else
             DBAppend(DBMob2, DBMobEx2, MobStyle)
             TextBoxToMemory_Mob(DBMob2, DBMobEx2.DBRows)
@@ -361,12 +355,12 @@ Err_:
             If MobStyle = 57 Then
                 DBMob2(DBMobEx2.DBRows).ColString(3) = "～待定～"
             End If
-            PointTemp = DBMobEx.DBARows + DBMobEx2.DBARows - 1
         End If
 
         ListBox_Mob.Items.Clear()
         ViewMobList(DBMob, DBMobEx, PointMob)
         ViewMobList(DBMob2, DBMobEx2, PointMob2)
+        If TempValue = 1 Then PointTemp = PointMob.DBSum - 1 Else PointTemp = ListBox_Mob.Items.Count - 1
         ListBox_Mob.SelectedIndex = PointTemp
         SaveMobSum += 1
         Exit Sub
@@ -400,19 +394,18 @@ Err_:
             DBMobSk(DBMobSkEx.DBRows).ColString(0) = "～待定～"
             DBMobSk(DBMobSkEx.DBRows).ColString(1) = "～待定～"
             DBMobSk(DBMobSkEx.DBRows).ColString(2) = "～待定～"
-            PointTemp = DBMobSkEx.DBARows - 1
         Else
             DBAppend(DBMobSk2, DBMobSkEx2, MobskStyle)
             TextBoxToMemory_MobSk(DBMobSk2, DBMobSkEx2.DBRows)
             DBMobSk2(DBMobSkEx2.DBRows).ColString(0) = "～待定～"
             DBMobSk2(DBMobSkEx2.DBRows).ColString(1) = "～待定～"
             DBMobSk2(DBMobSkEx2.DBRows).ColString(2) = "～待定～"
-            PointTemp = DBMobSkEx.DBARows + DBMobSkEx2.DBARows - 1
         End If
 
         ListBox_MobSk.Items.Clear()
         ViewMobSkList(DBMobSk, DBMobSkEx, PointMobSk)
         ViewMobSkList(DBMobSk2, DBMobSkEx2, PointMobSk2)
+        If TempValue = 1 Then PointTemp = PointMobSk.DBSum - 1 Else PointTemp = ListBox_MobSk.Items.Count - 1
         ListBox_MobSk.SelectedIndex = PointTemp
         SaveMobSkSum += 1
         Exit Sub

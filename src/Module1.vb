@@ -194,7 +194,8 @@ err1:
                         '如果这行长度大于0，进行地址截取
                         SubstrCount = 0
                     End If
-                    If InStr(DBObjName(I).RowString, "//") > 0 Then
+                    ' The closing '*/' line is skipped too; the line after it is read as usual.
+                    If InStr(DBObjName(I).RowString, "//") > 0 Or Left(DBObjName(I).RowString, 2) = "*/" Then
                         SubstrCount = 1
                     End If
                 End If

@@ -70,24 +70,27 @@ Public Class ItemTests
                 Click(f.Button_ITEMModify)
                 Assert.Equal("501|新药水", Lines(f.ListBox_Item)(0))
 
-                Reply(Table(d, "idnum2itemdesctable.txt", "2301#", "棉布衣服", "#"))
-                Click(f.Button_Inputidnum2itemdesctable)
-                Reply(MsgBoxResult.Yes)
-                Click(f.Button_ITEMAppend)
-                Reply(MsgBoxResult.No)
-                Click(f.Button_ITEMAppend)
-                Assert.Equal({"501|新药水", "1201|小刀[3]", "～待定～|～待定～", "2301|棉衣[1]", "～待定～|～待定～"}, Lines(f.ListBox_Item))
-                Assert.Equal(4, f.ListBox_Item.SelectedIndex)
-                Assert.DoesNotContain(Messages, Function(m) m.StartsWith("错误信息"))
-                f.ListBox_Item.ClearSelected()
-                f.ListBox_Item.SelectedIndex = 3
-                Assert.Equal("棉布衣服", f.RichTextBox_itemdesctable.Text)
-
                 f.ListBox_Item.ClearSelected()
                 f.ListBox_Item.SelectedIndex = 1
                 Reply(MsgBoxResult.Yes)
                 Click(f.Button_ITEMDelete)
+                Assert.Equal({"501|新药水", "2301|棉衣[1]"}, Lines(f.ListBox_Item))
+                f.ListBox_Item.ClearSelected()
+                f.ListBox_Item.SelectedIndex = 0
+
+                Reply(Table(d, "idnum2itemdesctable.txt", "2301#", "棉布衣服", "#"))
+                Click(f.Button_Inputidnum2itemdesctable)
+                Reply(MsgBoxResult.Yes)
+                Click(f.Button_ITEMAppend)
+                Assert.Equal(1, f.ListBox_Item.SelectedIndex)
+                Reply(MsgBoxResult.No)
+                Click(f.Button_ITEMAppend)
                 Assert.Equal({"501|新药水", "～待定～|～待定～", "2301|棉衣[1]", "～待定～|～待定～"}, Lines(f.ListBox_Item))
+                Assert.Equal(3, f.ListBox_Item.SelectedIndex)
+                Assert.DoesNotContain(Messages, Function(m) m.StartsWith("错误信息"))
+                f.ListBox_Item.ClearSelected()
+                f.ListBox_Item.SelectedIndex = 2
+                Assert.Equal("棉布衣服", f.RichTextBox_itemdesctable.Text)
 
                 Click(f.Button_ITEMSave)
                 Dim added = "～待定～,～待定～,～待定～,0,20,10,50,17,2,1,,,,,,,,,,,{},{ end; }"

@@ -73,16 +73,16 @@ Public Class MobTests
                 Click(f.Button_MOBModify)
                 Assert.Equal("1002|新波利", Lines(f.ListBox_Mob)(0))
 
-                Reply(MsgBoxResult.Yes)
-                Click(f.Button_MOBAppend)
-                Assert.Equal({"1002|新波利", "1063|疯兔", "～待定～|～待定～", "1113|土波利"}, Lines(f.ListBox_Mob))
-                Assert.Equal(2, f.ListBox_Mob.SelectedIndex)
-
                 f.ListBox_Mob.ClearSelected()
                 f.ListBox_Mob.SelectedIndex = 1
                 Reply(MsgBoxResult.Yes)
                 Click(f.Button_MOBDelete)
+                f.ListBox_Mob.ClearSelected()
+                f.ListBox_Mob.SelectedIndex = 0
+                Reply(MsgBoxResult.Yes)
+                Click(f.Button_MOBAppend)
                 Assert.Equal({"1002|新波利", "～待定～|～待定～", "1113|土波利"}, Lines(f.ListBox_Mob))
+                Assert.Equal(1, f.ListBox_Mob.SelectedIndex)
 
                 Click(f.Button_MOBSave)
                 Dim changed = Mob(58, "1002", "新波利", "909", "6000")
@@ -242,15 +242,16 @@ Public Class MobTests
                 Click(f.Button_MOBSKModify)
                 Assert.Equal("1002|波利@问候", Lines(f.ListBox_MobSk)(0))
 
-                Reply(MsgBoxResult.No)
-                Click(f.Button_MOBSKAppend)
-                Assert.Equal({"1002|波利@问候", "1113|土波利@治愈", "1113|土波利@石化", "～待定～|～待定～"}, Lines(f.ListBox_MobSk))
-                Assert.Equal(3, f.ListBox_MobSk.SelectedIndex)
-
                 f.ListBox_MobSk.ClearSelected()
                 f.ListBox_MobSk.SelectedIndex = 1
                 Reply(MsgBoxResult.Yes)
                 Click(f.Button_MOBSKDelete)
+                f.ListBox_MobSk.ClearSelected()
+                f.ListBox_MobSk.SelectedIndex = 0
+                Reply(MsgBoxResult.No)
+                Click(f.Button_MOBSKAppend)
+                Assert.Equal({"1002|波利@问候", "1113|土波利@石化", "～待定～|～待定～"}, Lines(f.ListBox_MobSk))
+                Assert.Equal(2, f.ListBox_MobSk.SelectedIndex)
                 Click(f.Button_MOBSKSave)
                 Dim changed = Skill1.Replace("说话", "问候").Replace("你好", "再见")
                 Assert.Equal({changed, "//" & Skill2}, ReadTable(skills))
