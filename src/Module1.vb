@@ -185,17 +185,16 @@ err1:
                     SubstrCount = 2
                 End If
                 If Left(DBObjName(I).RowString, 2) = "*/" Then
+                    ' The closing line itself is skipped; the line after it is read as usual.
                     SubstrCount = 1
-                End If
-                If SubstrCount = 1 Then
+                ElseIf SubstrCount = 1 Then
                     '如果存在文字，反向标识
                     CommaStr = Len(DBObjName(I).RowString)
                     If CommaStr > 0 Then
                         '如果这行长度大于0，进行地址截取
                         SubstrCount = 0
                     End If
-                    ' The closing '*/' line is skipped too; the line after it is read as usual.
-                    If InStr(DBObjName(I).RowString, "//") > 0 Or Left(DBObjName(I).RowString, 2) = "*/" Then
+                    If InStr(DBObjName(I).RowString, "//") > 0 Then
                         SubstrCount = 1
                     End If
                 End If
