@@ -26,10 +26,10 @@ Partial Public Class FrmEditor
         Filter = CInt(Microsoft.VisualBasic.Left(ComboBox_MOBFilter.Text, 2))
         SchString = UCase(TextBox_MOBFilter.Text)
         ' In the 56-column layout every column from 3 on sits one lower than in the 57-column
-        ' layout. The number is shifted up to pick the case, then shifted back inside each case to
-        ' read the real column. Example: choice 23 in the 56 layout selects case 24 and then reads
-        ' column 23.
-        If MobStyle = 56 Then
+        ' layout. From 2 on, the number is shifted up to pick the case, then shifted back inside
+        ' each case to read the real column; 0 and 1 pick the name search in either layout.
+        ' Example: choice 23 in the 56 layout selects case 24 and then reads column 23.
+        If MobStyle = 56 And Filter > 1 Then
             Filter = Filter + 1
         End If
         Select Case Filter

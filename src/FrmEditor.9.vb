@@ -109,6 +109,7 @@ err_handle:
 
 err_handle:
         MsgBox(Err.Description, MsgBoxStyle.Exclamation, "提示")
+        If Out1 IsNot Nothing Then Out1.Dispose()
     End Sub
 
     Private Sub OutPutitemslottable(ByVal node_bool As Boolean)

@@ -31,12 +31,13 @@ err_Renamed:
     End Sub
 
     ''' <summary>
-    ''' This runs on both show and hide. Every box is cleared, then refilled from the editor's text
-    ''' box.
+    ''' This also fires on hide, so everything after the first test runs only on show. Every box is
+    ''' cleared, then refilled from the editor's text box.
     ''' </summary>
     Private Sub FrmITEMUpper_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
     Handles Me.VisibleChanged
         On Error GoTo err_Renamed
+        If Me.Visible = False Then Exit Sub
         FrmITEMUpper2.Visible = False
 
         Dim ctl As Control

@@ -30,11 +30,12 @@ ErrHandler:
 
   
     ''' <summary>
-    ''' Runs on both showing and hiding, so the boxes are cleared and reloaded from the editor field
-    ''' each time.
+    ''' Also fires on hiding, so the rest runs only on showing: the boxes are cleared and reloaded
+    ''' from the editor field each time.
     ''' </summary>
     Private Sub FrmITEMUpper2_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         On Error GoTo ErrHandler
+        If Me.Visible = False Then Exit Sub
         FrmITEMUpper.Visible = False
         Dim enumControl As Control
         For Each enumControl In Me.Controls
