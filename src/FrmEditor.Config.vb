@@ -73,9 +73,9 @@ Err_:
         Me.ContextMenuStrip_ITEMType.Items.Add("08、宠物饰品")
         Me.ContextMenuStrip_ITEMType.Items.Add("10、箭矢")
 
-        Me.ContextMenuStrip__ITEMRefine.Items.Clear()
-        Me.ContextMenuStrip__ITEMRefine.Items.Add("00、不可精炼")
-        Me.ContextMenuStrip__ITEMRefine.Items.Add("01、可精炼")
+        Me.ContextMenuStrip_ITEMRefine.Items.Clear()
+        Me.ContextMenuStrip_ITEMRefine.Items.Add("00、不可精炼")
+        Me.ContextMenuStrip_ITEMRefine.Items.Add("01、可精炼")
 
 
         Me.ContextMenuStrip_ITEMGender.Items.Clear()

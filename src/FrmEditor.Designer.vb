@@ -39,7 +39,7 @@ Partial Class FrmEditor
     Friend WithEvents TextBox_ITEMEName As System.Windows.Forms.TextBox
     Friend WithEvents Label69 As System.Windows.Forms.Label
     Friend WithEvents TextBox_ITEMUnequip_Script As System.Windows.Forms.TextBox
-    Friend WithEvents Label＿ITEMUnequip_Script As System.Windows.Forms.Label
+    Friend WithEvents Label_ITEMUnequip_Script As System.Windows.Forms.Label
     Friend WithEvents TextBox_ITEMEquip_Script As System.Windows.Forms.TextBox
     Friend WithEvents Label71 As System.Windows.Forms.Label
     Friend WithEvents TextBox_ITEMScript As System.Windows.Forms.TextBox

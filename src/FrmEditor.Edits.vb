@@ -29,7 +29,7 @@ Partial Public Class FrmEditor
         DBObjName(DBIndex).ColString(15) = TextBox_MOBSKval4.Text
         DBObjName(DBIndex).ColString(16) = TextBox_MOBSKval5.Text
         DBObjName(DBIndex).ColString(17) = TextBox_MOBSKemotion.Text
-        DBObjName(DBIndex).ColString(18) = TextBox_MOBSTakll.Text
+        DBObjName(DBIndex).ColString(18) = TextBox_MOBSKtalk.Text
 
         Exit Sub
 Err_:
@@ -441,7 +441,7 @@ Err_:
         ContextMenuStrip_ITEMType.Show(TextBox_ITEMType, e.Location)
     End Sub
     Private Sub TextBox_ITEMRefine_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox_ITEMRefine.MouseClick
-        ContextMenuStrip__ITEMRefine.Show(TextBox_ITEMRefine, e.Location)
+        ContextMenuStrip_ITEMRefine.Show(TextBox_ITEMRefine, e.Location)
     End Sub
     Private Sub TextBox_ITEMGender_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox_ITEMGender.MouseClick
         ContextMenuStrip_ITEMGender.Show(TextBox_ITEMGender, e.Location)

@@ -87,7 +87,7 @@ EXIT_Button_EnableConfig_Click:
         TextBox_ITEMType.Text = CLng(VB.Left(e.ClickedItem.Text, 2))
     End Sub
 
-    Private Sub ContextMenuStrip__ITEMRefine_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles ContextMenuStrip__ITEMRefine.ItemClicked
+    Private Sub ContextMenuStrip_ITEMRefine_ItemClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.ToolStripItemClickedEventArgs) Handles ContextMenuStrip_ITEMRefine.ItemClicked
 
         On Error Resume Next
         TextBox_ITEMRefine.Text = CLng(VB.Left(e.ClickedItem.Text, 2))
@@ -422,9 +422,9 @@ EXIT_Button_Open_Click:
         MsgBox(Err.Description, MsgBoxStyle.Information, "错误")
     End Sub
 
-    Private Sub Butto_SETPATH_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Butto_SETPATH.Click
+    Private Sub Button_SETPATH_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_SETPATH.Click
 
-        On Error GoTo EXIT_Butto_SETPATH_Click
+        On Error GoTo EXIT_Button_SETPATH_Click
         With FolderBrowserDialog
             If .ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
             If My.Computer.FileSystem.DirectoryExists(.SelectedPath) = True Then
@@ -435,7 +435,7 @@ EXIT_Button_Open_Click:
         End With
         Exit Sub
 
-EXIT_Butto_SETPATH_Click:
+EXIT_Button_SETPATH_Click:
         MsgBox(Err.Description, MsgBoxStyle.Information, "错误")
     End Sub
 

@@ -190,7 +190,7 @@ errh:     '发生错误时执行的动作
             Case TextBox_MOBDrop9id.Name
                 TextBox_MOBDrop9Name.Text = ""
             Case TextBox_MOBDropCardid.Name
-                MOBDropCardName.Text = ""
+                TextBox_MOBDropCardName.Text = ""
             Case TextBox_MOBMVP1id.Name
                 TextBox_MOBMVP1Name.Text = ""
             Case TextBox_MOBMVP2id.Name
@@ -233,7 +233,7 @@ errh:     '发生错误时执行的动作
                         Case TextBox_MOBDrop9id.Name
                             TextBox_MOBDrop9Name.Text = DBItem(i).ColString(2) & StrKey
                         Case TextBox_MOBDropCardid.Name
-                            MOBDropCardName.Text = DBItem(i).ColString(2) & StrKey
+                            TextBox_MOBDropCardName.Text = DBItem(i).ColString(2) & StrKey
                         Case TextBox_MOBMVP1id.Name
                             TextBox_MOBMVP1Name.Text = DBItem(i).ColString(2) & StrKey
                         Case TextBox_MOBMVP2id.Name
@@ -269,7 +269,7 @@ errh:     '发生错误时执行的动作
                         Case TextBox_MOBDrop9id.Name
                             TextBox_MOBDrop9Name.Text = DBItem2(i).ColString(2) & StrKey
                         Case TextBox_MOBDropCardid.Name
-                            MOBDropCardName.Text = DBItem2(i).ColString(2) & StrKey
+                            TextBox_MOBDropCardName.Text = DBItem2(i).ColString(2) & StrKey
                         Case TextBox_MOBMVP1id.Name
                             TextBox_MOBMVP1Name.Text = DBItem2(i).ColString(2) & StrKey
                         Case TextBox_MOBMVP2id.Name
@@ -334,7 +334,7 @@ errh:     '发生错误时执行的动作
         MsgBox(Err.Description, vbExclamation, "提示")
     End Sub
 
-    Private Sub TextBox_MOBDrop1Name_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox_MOBDrop1Name.MouseClick, TextBox_MOBDrop2Name.MouseClick, TextBox_MOBDrop3Name.MouseClick, TextBox_MOBDrop4Name.MouseClick, TextBox_MOBDrop5Name.MouseClick, TextBox_MOBDrop6Name.MouseClick, TextBox_MOBDrop7Name.MouseClick, TextBox_MOBDrop8Name.MouseClick, TextBox_MOBDrop9Name.MouseClick, MOBDropCardName.MouseClick, TextBox_MOBMVP1Name.MouseClick, TextBox_MOBMVP2Name.MouseClick, TextBox_MOBMVP3Name.MouseClick
+    Private Sub TextBox_MOBDrop1Name_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox_MOBDrop1Name.MouseClick, TextBox_MOBDrop2Name.MouseClick, TextBox_MOBDrop3Name.MouseClick, TextBox_MOBDrop4Name.MouseClick, TextBox_MOBDrop5Name.MouseClick, TextBox_MOBDrop6Name.MouseClick, TextBox_MOBDrop7Name.MouseClick, TextBox_MOBDrop8Name.MouseClick, TextBox_MOBDrop9Name.MouseClick, TextBox_MOBDropCardName.MouseClick, TextBox_MOBMVP1Name.MouseClick, TextBox_MOBMVP2Name.MouseClick, TextBox_MOBMVP3Name.MouseClick
         On Error GoTo errh
         If ListBox_Mob.Items.Count = 0 Then Exit Sub
         ' When the item list is filtered, it is reloaded in full, item_db first, so the slot's

@@ -7,7 +7,7 @@ Partial Class FrmEditor
     Friend WithEvents Button_MOBModify As System.Windows.Forms.Button
     Friend WithEvents Button_MOBAppend As System.Windows.Forms.Button
     Friend WithEvents GroupBox_MOBDrop As System.Windows.Forms.GroupBox
-    Friend WithEvents MOBDropCardName As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_MOBDropCardName As System.Windows.Forms.TextBox
     Friend WithEvents TextBox_MOBDrop9Name As System.Windows.Forms.TextBox
     Friend WithEvents TextBox_MOBDrop8Name As System.Windows.Forms.TextBox
     Friend WithEvents TextBox_MOBDrop3Name As System.Windows.Forms.TextBox

@@ -26,7 +26,7 @@ Partial Class FrmEditor
     Friend WithEvents Button_BAKNow As System.Windows.Forms.Button
     Friend WithEvents CheckBox_BestrowInfo As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox_AutoMKDir As System.Windows.Forms.CheckBox
-    Friend WithEvents Butto_SETPATH As System.Windows.Forms.Button
+    Friend WithEvents Button_SETPATH As System.Windows.Forms.Button
     Friend WithEvents TextBox_BAKPath As System.Windows.Forms.TextBox
     Friend WithEvents Label94 As System.Windows.Forms.Label
     Friend WithEvents GroupBox_DBPath As System.Windows.Forms.GroupBox
@@ -56,7 +56,7 @@ Partial Class FrmEditor
     Friend WithEvents ContextMenuStrip_MOBSKcancelable As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ContextMenuStrip_MOBScale As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ContextMenuStrip_MOBRace As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents ContextMenuStrip__ITEMRefine As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ContextMenuStrip_ITEMRefine As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ContextMenuStrip_ITEMType As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents ContextMenuStrip_ITEMGender As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents Button_OPTION As System.Windows.Forms.Button

@@ -612,7 +612,7 @@ ErrorHandle:
         TextBox_MOBSKval4.Text = DBObjName(DBIndex).ColString(15)
         TextBox_MOBSKval5.Text = DBObjName(DBIndex).ColString(16)
         TextBox_MOBSKemotion.Text = DBObjName(DBIndex).ColString(17)
-        TextBox_MOBSTakll.Text = DBObjName(DBIndex).ColString(18)
+        TextBox_MOBSKtalk.Text = DBObjName(DBIndex).ColString(18)
 
 		Exit Sub
 ErrorHandle: 

@@ -71,7 +71,7 @@ Partial Public Class FrmEditor
         Me.TextBox_ITEMScript = New System.Windows.Forms.TextBox
         Me.Label71 = New System.Windows.Forms.Label
         Me.TextBox_ITEMEquip_Script = New System.Windows.Forms.TextBox
-        Me.Label＿ITEMUnequip_Script = New System.Windows.Forms.Label
+        Me.Label_ITEMUnequip_Script = New System.Windows.Forms.Label
         Me.TextBox_ITEMUnequip_Script = New System.Windows.Forms.TextBox
         Me.Button_ITEMAppend = New System.Windows.Forms.Button
         Me.Button_ITEMModify = New System.Windows.Forms.Button
@@ -211,7 +211,7 @@ Partial Public Class FrmEditor
         Me.TextBox_MOBDropCardid = New System.Windows.Forms.TextBox
         Me.Label40 = New System.Windows.Forms.Label
         Me.TextBox_MOBDropCardper = New System.Windows.Forms.TextBox
-        Me.MOBDropCardName = New System.Windows.Forms.TextBox
+        Me.TextBox_MOBDropCardName = New System.Windows.Forms.TextBox
         Me.GroupBox_MOBMVP = New System.Windows.Forms.GroupBox
         Me.Label57 = New System.Windows.Forms.Label
         Me.TextBox_MOBMEXP = New System.Windows.Forms.TextBox
@@ -287,7 +287,7 @@ Partial Public Class FrmEditor
         Me.Label145 = New System.Windows.Forms.Label
         Me.TextBox_MOBSKemotion = New System.Windows.Forms.TextBox
         Me.Label105 = New System.Windows.Forms.Label
-        Me.TextBox_MOBSTakll = New System.Windows.Forms.TextBox
+        Me.TextBox_MOBSKtalk = New System.Windows.Forms.TextBox
         Me.Button_MOBSKAppend = New System.Windows.Forms.Button
         Me.Button_MOBSKModify = New System.Windows.Forms.Button
         Me.Button_MOBSKDelete = New System.Windows.Forms.Button
@@ -315,7 +315,7 @@ Partial Public Class FrmEditor
         Me.GroupBox_BAKPATH = New System.Windows.Forms.GroupBox
         Me.Label94 = New System.Windows.Forms.Label
         Me.TextBox_BAKPath = New System.Windows.Forms.TextBox
-        Me.Butto_SETPATH = New System.Windows.Forms.Button
+        Me.Button_SETPATH = New System.Windows.Forms.Button
         Me.CheckBox_AutoMKDir = New System.Windows.Forms.CheckBox
         Me.CheckBox_BestrowInfo = New System.Windows.Forms.CheckBox
         Me.Button_BAKNow = New System.Windows.Forms.Button
@@ -336,7 +336,7 @@ Partial Public Class FrmEditor
         Me.GroupBox_MyInfo = New System.Windows.Forms.GroupBox
         Me.Label106 = New System.Windows.Forms.Label
         Me.ContextMenuStrip_ITEMType = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.ContextMenuStrip__ITEMRefine = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.ContextMenuStrip_ITEMRefine = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.ContextMenuStrip_ITEMGender = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.ContextMenuStrip_MOBScale = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.ContextMenuStrip_MOBRace = New System.Windows.Forms.ContextMenuStrip(Me.components)
@@ -581,7 +581,7 @@ Partial Public Class FrmEditor
         'GroupBox_ITEMINFO
         '
         Me.GroupBox_ITEMINFO.Controls.Add(Me.TextBox_ITEMUnequip_Script)
-        Me.GroupBox_ITEMINFO.Controls.Add(Me.Label＿ITEMUnequip_Script)
+        Me.GroupBox_ITEMINFO.Controls.Add(Me.Label_ITEMUnequip_Script)
         Me.GroupBox_ITEMINFO.Controls.Add(Me.TextBox_ITEMEquip_Script)
         Me.GroupBox_ITEMINFO.Controls.Add(Me.Label71)
         Me.GroupBox_ITEMINFO.Controls.Add(Me.TextBox_ITEMScript)
@@ -946,13 +946,13 @@ Partial Public Class FrmEditor
         Me.TextBox_ITEMEquip_Script.Size = New System.Drawing.Size(370, 21)
         Me.TextBox_ITEMEquip_Script.TabIndex = 61
         '
-        'Label＿ITEMUnequip_Script
+        'Label_ITEMUnequip_Script
         '
-        Me.Label＿ITEMUnequip_Script.AutoSize = True
-        Me.Label＿ITEMUnequip_Script.Location = New System.Drawing.Point(8, 345)
-        Me.Label＿ITEMUnequip_Script.Name = "Label＿ITEMUnequip_Script"
-        Me.Label＿ITEMUnequip_Script.TabIndex = 62
-        Me.Label＿ITEMUnequip_Script.Text = "卸装效果"
+        Me.Label_ITEMUnequip_Script.AutoSize = True
+        Me.Label_ITEMUnequip_Script.Location = New System.Drawing.Point(8, 345)
+        Me.Label_ITEMUnequip_Script.Name = "Label_ITEMUnequip_Script"
+        Me.Label_ITEMUnequip_Script.TabIndex = 62
+        Me.Label_ITEMUnequip_Script.Text = "卸装效果"
         '
         'TextBox_ITEMUnequip_Script
         '
@@ -1720,7 +1720,7 @@ Partial Public Class FrmEditor
         '
         'GroupBox_MOBDrop
         '
-        Me.GroupBox_MOBDrop.Controls.Add(Me.MOBDropCardName)
+        Me.GroupBox_MOBDrop.Controls.Add(Me.TextBox_MOBDropCardName)
         Me.GroupBox_MOBDrop.Controls.Add(Me.TextBox_MOBDropCardper)
         Me.GroupBox_MOBDrop.Controls.Add(Me.Label40)
         Me.GroupBox_MOBDrop.Controls.Add(Me.TextBox_MOBDropCardid)
@@ -2158,14 +2158,14 @@ Partial Public Class FrmEditor
         Me.TextBox_MOBDropCardper.Size = New System.Drawing.Size(50, 21)
         Me.TextBox_MOBDropCardper.TabIndex = 201
         '
-        'MOBDropCardName
+        'TextBox_MOBDropCardName
         '
-        Me.MOBDropCardName.Location = New System.Drawing.Point(198, 263)
-        Me.MOBDropCardName.Name = "MOBDropCardName"
-        Me.MOBDropCardName.ReadOnly = True
-        Me.MOBDropCardName.Size = New System.Drawing.Size(172, 21)
-        Me.MOBDropCardName.TabIndex = 202
-        Me.MOBDropCardName.Tag = "10"
+        Me.TextBox_MOBDropCardName.Location = New System.Drawing.Point(198, 263)
+        Me.TextBox_MOBDropCardName.Name = "TextBox_MOBDropCardName"
+        Me.TextBox_MOBDropCardName.ReadOnly = True
+        Me.TextBox_MOBDropCardName.Size = New System.Drawing.Size(172, 21)
+        Me.TextBox_MOBDropCardName.TabIndex = 202
+        Me.TextBox_MOBDropCardName.Tag = "10"
         '
         'GroupBox_MOBMVP
         '
@@ -2502,7 +2502,7 @@ Partial Public Class FrmEditor
         '
         'GroupBox_MobSkInfo
         '
-        Me.GroupBox_MobSkInfo.Controls.Add(Me.TextBox_MOBSTakll)
+        Me.GroupBox_MobSkInfo.Controls.Add(Me.TextBox_MOBSKtalk)
         Me.GroupBox_MobSkInfo.Controls.Add(Me.Label105)
         Me.GroupBox_MobSkInfo.Controls.Add(Me.TextBox_MOBSKemotion)
         Me.GroupBox_MobSkInfo.Controls.Add(Me.Label145)
@@ -2825,12 +2825,12 @@ Partial Public Class FrmEditor
         Me.Label105.TabIndex = 277
         Me.Label105.Text = "对话"
         '
-        'TextBox_MOBSTakll
+        'TextBox_MOBSKtalk
         '
-        Me.TextBox_MOBSTakll.Location = New System.Drawing.Point(410, 236)
-        Me.TextBox_MOBSTakll.Name = "TextBox_MOBSTakll"
-        Me.TextBox_MOBSTakll.Size = New System.Drawing.Size(240, 21)
-        Me.TextBox_MOBSTakll.TabIndex = 278
+        Me.TextBox_MOBSKtalk.Location = New System.Drawing.Point(410, 236)
+        Me.TextBox_MOBSKtalk.Name = "TextBox_MOBSKtalk"
+        Me.TextBox_MOBSKtalk.Size = New System.Drawing.Size(240, 21)
+        Me.TextBox_MOBSKtalk.TabIndex = 278
         '
         'Button_MOBSKAppend
         '
@@ -3048,7 +3048,7 @@ Partial Public Class FrmEditor
         Me.GroupBox_BAKPATH.Controls.Add(Me.Button_BAKNow)
         Me.GroupBox_BAKPATH.Controls.Add(Me.CheckBox_BestrowInfo)
         Me.GroupBox_BAKPATH.Controls.Add(Me.CheckBox_AutoMKDir)
-        Me.GroupBox_BAKPATH.Controls.Add(Me.Butto_SETPATH)
+        Me.GroupBox_BAKPATH.Controls.Add(Me.Button_SETPATH)
         Me.GroupBox_BAKPATH.Controls.Add(Me.TextBox_BAKPath)
         Me.GroupBox_BAKPATH.Controls.Add(Me.Label94)
         Me.GroupBox_BAKPATH.Location = New System.Drawing.Point(6, 202)
@@ -3073,13 +3073,13 @@ Partial Public Class FrmEditor
         Me.TextBox_BAKPath.Size = New System.Drawing.Size(370, 21)
         Me.TextBox_BAKPath.TabIndex = 305
         '
-        'Butto_SETPATH
+        'Button_SETPATH
         '
-        Me.Butto_SETPATH.Location = New System.Drawing.Point(476, 23)
-        Me.Butto_SETPATH.Name = "Butto_SETPATH"
-        Me.Butto_SETPATH.Size = New System.Drawing.Size(75, 23)
-        Me.Butto_SETPATH.TabIndex = 306
-        Me.Butto_SETPATH.Text = "选择"
+        Me.Button_SETPATH.Location = New System.Drawing.Point(476, 23)
+        Me.Button_SETPATH.Name = "Button_SETPATH"
+        Me.Button_SETPATH.Size = New System.Drawing.Size(75, 23)
+        Me.Button_SETPATH.TabIndex = 306
+        Me.Button_SETPATH.Text = "选择"
         '
         'CheckBox_AutoMKDir
         '
@@ -3258,10 +3258,10 @@ Partial Public Class FrmEditor
         Me.ContextMenuStrip_ITEMType.Name = "ContextMenuStrip_ITEMType"
         Me.ContextMenuStrip_ITEMType.Size = New System.Drawing.Size(61, 4)
         '
-        'ContextMenuStrip__ITEMRefine
+        'ContextMenuStrip_ITEMRefine
         '
-        Me.ContextMenuStrip__ITEMRefine.Name = "ContextMenuStrip__ITEMRefine"
-        Me.ContextMenuStrip__ITEMRefine.Size = New System.Drawing.Size(61, 4)
+        Me.ContextMenuStrip_ITEMRefine.Name = "ContextMenuStrip_ITEMRefine"
+        Me.ContextMenuStrip_ITEMRefine.Size = New System.Drawing.Size(61, 4)
         '
         'ContextMenuStrip_ITEMGender
         '
@@ -3384,7 +3384,7 @@ Partial Public Class FrmEditor
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents Button_LoadPath As System.Windows.Forms.Button
     Friend WithEvents Button_SavePath As System.Windows.Forms.Button
-    Friend WithEvents TextBox_MOBSTakll As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_MOBSKtalk As System.Windows.Forms.TextBox
     Friend WithEvents Label105 As System.Windows.Forms.Label
     Friend WithEvents RadioAthena3 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioAthena2 As System.Windows.Forms.RadioButton

@@ -19,7 +19,7 @@ Public Class MobTests
                     Assert.Equal(c.Skip(5), {f.TextBox_MOBLV.Text, f.TextBox_MOBMEXP.Text, f.TextBox_MOBIName.Text})
                     Assert.Equal({"1002", "c1", "波利", "501", "波利卡片", "小刀[3]", "c" & (CInt(c(2)) + 1)},
                                  {f.TextBox_MOBID.Text, f.TextBox_MOBName.Text, f.TextBox_MOBKName.Text, f.TextBox_MOBDrop1id.Text,
-                                  f.MOBDropCardName.Text, f.TextBox_MOBMVP1Name.Text, f.TextBox_MOBDrop1per.Text})
+                                  f.TextBox_MOBDropCardName.Text, f.TextBox_MOBMVP1Name.Text, f.TextBox_MOBDrop1per.Text})
                     Assert.Equal("红色药水", f.TextBox_MOBDrop1Name.Text)
                 Next
             End Sub)
@@ -211,7 +211,7 @@ Public Class MobTests
                                                   f.TextBox_MOBSKSKILL_LV.Text, f.TextBox_MOBSKrate.Text, f.TextBox_MOBSKcasttime.Text, f.TextBox_MOBSKdelay.Text,
                                                   f.TextBox_MOBSKcancelable.Text, f.TextBox_MOBSKtarget.Text, f.TextBox_MOBSKcondition_type.Text,
                                                   f.TextBox_MOBSKcondition_value.Text, f.TextBox_MOBSKval1.Text, f.TextBox_MOBSKval2.Text, f.TextBox_MOBSKval3.Text,
-                                                  f.TextBox_MOBSKval4.Text, f.TextBox_MOBSKval5.Text, f.TextBox_MOBSKemotion.Text, f.TextBox_MOBSTakll.Text})
+                                                  f.TextBox_MOBSKval4.Text, f.TextBox_MOBSKval5.Text, f.TextBox_MOBSKemotion.Text, f.TextBox_MOBSKtalk.Text})
                 f.TextBox_MOBSKFilter.Text = "治愈"
                 Assert.Equal({"1113|土波利@治愈"}, Lines(f.ListBox_MobSk))
                 f.TextBox_MOBSKFilter.Text = ""
@@ -238,7 +238,7 @@ Public Class MobTests
                 Apply(1, skill:=skills, skill2:=skills2)
                 f.ListBox_MobSk.SelectedIndex = 0
                 f.TextBox_MOBSKinfo.Text = "波利@问候"
-                f.TextBox_MOBSTakll.Text = "再见"
+                f.TextBox_MOBSKtalk.Text = "再见"
                 Click(f.Button_MOBSKModify)
                 Assert.Equal("1002|波利@问候", Lines(f.ListBox_MobSk)(0))
 

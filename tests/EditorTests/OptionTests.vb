@@ -119,7 +119,7 @@ Public Class OptionTests
                 Assert.Equal({"请先选择备份路径!"}, Messages)
 
                 Reply(bak)
-                Click(f.Butto_SETPATH)
+                Click(f.Button_SETPATH)
                 Assert.Equal(bak & "\", f.TextBox_BAKPath.Text)
                 f.CheckBox_AutoMKDir.Checked = True
                 f.CheckBox_BestrowInfo.Checked = True
