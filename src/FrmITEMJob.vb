@@ -32,7 +32,7 @@ Err_Handle:
     Private Sub Button_ITEMJobSure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_ITEMJobSure.Click
         On Error GoTo Err_Handle
         Dim strHex, strJob1, strJob2 As String
-        Dim intSum, intLen, intSum1, intSum2 As Integer
+        Dim intSum, boxNumber, intSum1, intSum2 As Integer
         '-----------------------------------------------
         Select Case ItemStyle
             Case 19, 20
@@ -41,9 +41,9 @@ Err_Handle:
                     If TypeOf ctlControl Is CheckBox AndAlso DirectCast(ctlControl, CheckBox).Checked = True Then
                         ' The bit number comes from the last two characters of the control name.
                         ' Renaming a box to end in anything but its two-digit number breaks this.
-                        intLen = CInt(Microsoft.VisualBasic.Right(DirectCast(ctlControl, CheckBox).Name, 2))
+                        boxNumber = CInt(Microsoft.VisualBasic.Right(DirectCast(ctlControl, CheckBox).Name, 2))
                         ' Box n adds 2^(n-1). For example, boxes 01 and 03 give 1 + 4 = 5.
-                        intSum += 2 ^ (intLen - 1)
+                        intSum += 2 ^ (boxNumber - 1)
                     End If
                 Next
                 FrmEditor.TextBox_ITEMJob.Text = intSum
@@ -52,14 +52,14 @@ Err_Handle:
                 intSum2 = 0
                 For Each ctlControl As Control In Me.Controls
                     If TypeOf ctlControl Is CheckBox AndAlso DirectCast(ctlControl, CheckBox).Checked = True Then
-                        intLen = CInt(Microsoft.VisualBasic.Right(DirectCast(ctlControl, CheckBox).Name, 2))
+                        boxNumber = CInt(Microsoft.VisualBasic.Right(DirectCast(ctlControl, CheckBox).Name, 2))
                         ' Boxes 01-16 build the low 16-bit word and boxes 17-32 build the high
                         ' word, each starting again at bit 0.
-                        Select Case intLen
+                        Select Case boxNumber
                             Case 1 To 16
-                                intSum1 += 2 ^ (intLen - 1)
+                                intSum1 += 2 ^ (boxNumber - 1)
                             Case 17 To 32
-                                intSum2 += 2 ^ (intLen - 17)
+                                intSum2 += 2 ^ (boxNumber - 17)
                         End Select
                     End If
                 Next
@@ -92,19 +92,19 @@ Err_Handle:
             If TypeOf ctlControl Is CheckBox Then DirectCast(ctlControl, CheckBox).Checked = False
         Next
         '-----------------------------------------------
-        Dim IntLen As Integer
+        Dim jobMask As Integer
         Select Case ItemStyle
             Case 19, 20
                 ' Non-numeric text, or values outside 1 to 1000333311, exit with no box ticked.
                 If Not IsNumeric(FrmEditor.TextBox_ITEMJob.Text) Then Exit Sub
-                IntLen = CInt(FrmEditor.TextBox_ITEMJob.Text)
-                If IntLen < 1 Or IntLen > 1000333311 Then Exit Sub
-                Dim inti As Integer = 1
-                ' Walks the bits from least significant upward. inti is the bit number plus one,
-                ' and each odd remainder ticks the matching box.
-                Do While Not IntLen = 0
-                    If IntLen Mod 2 = 1 Then
-                        Select Case inti
+                jobMask = CInt(FrmEditor.TextBox_ITEMJob.Text)
+                If jobMask < 1 Or jobMask > 1000333311 Then Exit Sub
+                Dim boxNumber As Integer = 1
+                ' Walks the bits from least significant upward. boxNumber is the bit number plus
+                ' one, and each odd remainder ticks the matching box.
+                Do While Not jobMask = 0
+                    If jobMask Mod 2 = 1 Then
+                        Select Case boxNumber
                             Case 1
                                 CheckBox_ITEMJob01.Checked = True
                             Case 2
@@ -167,8 +167,8 @@ Err_Handle:
                                 CheckBox_ITEMJob30.Checked = True
                         End Select
                     End If
-                    IntLen \= 2
-                    inti += 1
+                    jobMask \= 2
+                    boxNumber += 1
                 Loop
             Case 21
                 ' The text must be exactly "0x" followed by eight characters. Upper and lower case
@@ -177,11 +177,11 @@ Err_Handle:
                 ' "0X" is swapped for "&H" so IsNumeric reads the digits as a VB hex literal.
                 If Not IsNumeric(Replace(UCase(FrmEditor.TextBox_ITEMJob.Text), "0X", "&H")) Then Exit Sub
                 '-----------------------------------------------
-                IntLen = CInt("&H" & Mid(FrmEditor.TextBox_ITEMJob.Text, 7))
-                Dim inti As Integer = 1
-                Do While Not IntLen = 0
-                    If IntLen Mod 2 = 1 Then
-                        Select Case inti
+                jobMask = CInt("&H" & Mid(FrmEditor.TextBox_ITEMJob.Text, 7))
+                Dim boxNumber As Integer = 1
+                Do While Not jobMask = 0
+                    If jobMask Mod 2 = 1 Then
+                        Select Case boxNumber
                             Case 1
                                 CheckBox_ITEMJob01.Checked = True
                             Case 2
@@ -216,15 +216,15 @@ Err_Handle:
                                 CheckBox_ITEMJob16.Checked = True
                         End Select
                     End If
-                    IntLen \= 2
-                    inti += 1
+                    jobMask \= 2
+                    boxNumber += 1
                 Loop
                 '-----------------------------------------------
-                IntLen = CInt("&H" & Mid(FrmEditor.TextBox_ITEMJob.Text, 3, 4))
-                inti = 17
-                Do While Not IntLen = 0
-                    If IntLen Mod 2 = 1 Then
-                        Select Case inti
+                jobMask = CInt("&H" & Mid(FrmEditor.TextBox_ITEMJob.Text, 3, 4))
+                boxNumber = 17
+                Do While Not jobMask = 0
+                    If jobMask Mod 2 = 1 Then
+                        Select Case boxNumber
                             Case 17
                                 CheckBox_ITEMJob17.Checked = True
                             Case 18
@@ -259,8 +259,8 @@ Err_Handle:
                                 CheckBox_ITEMJob32.Checked = True
                         End Select
                     End If
-                    IntLen \= 2
-                    inti += 1
+                    jobMask \= 2
+                    boxNumber += 1
                 Loop
         End Select
         '-----------------------------------------------

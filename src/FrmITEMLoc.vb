@@ -12,7 +12,7 @@ Public Class FrmITEMLoc
     '确定
     Private Sub Button_ITEMLocSure_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_ITEMLocSure.Click
 
-        On Error GoTo STEP1
+        On Error GoTo ErrHandler
 
         Dim obj As Control
         Dim ITEMLoc As Integer = 0
@@ -33,13 +33,13 @@ Public Class FrmITEMLoc
         Me.Visible = False
 
         Exit Sub
-STEP1:
+ErrHandler:
         MsgBox("错误信息：" & vbCrLf & Err.Description, vbInformation, "提示")
     End Sub
 
     '可见是读取
     Private Sub FrmITEMLoc_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
-        On Error GoTo STEP1
+        On Error GoTo ErrHandler
 
         ' This event also fires on hide, so boxes are only reloaded on show.
         If Me.Visible = False Then Exit Sub
@@ -57,16 +57,13 @@ STEP1:
         '读取
         If IsNumeric(FrmEditor.TextBox_ITEMLoc.Text) Then
             Dim data As Integer = FrmEditor.TextBox_ITEMLoc.Text
-            Dim dataH As Integer
             Dim r As Integer
             ' Only bits 1 to 10, with or without bit 16, are read back; any other value, including
             ' 0, leaves every box unticked.
             If data >= 1 And data <= 1023 Or data >= 32768 And data <= 33791 Then
-                dataH = data
-
                 For r = 1 To 16
-                    If dataH = 0 Then Exit For
-                    If dataH Mod 2 = 1 Then
+                    If data = 0 Then Exit For
+                    If data Mod 2 = 1 Then
 
                         Select Case r
                             Case 1 : CheckBox_ITEMLoc01.Checked = True
@@ -82,12 +79,12 @@ STEP1:
                             Case 16 : CheckBox_ITEMLoc16.Checked = True
                         End Select
                     End If
-                    dataH \= 2
+                    data \= 2
                 Next
             End If
         End If
         Exit Sub
-STEP1:
+ErrHandler:
         MsgBox("错误信息：" & vbCrLf & Err.Description, vbInformation, "提示")
     End Sub
 

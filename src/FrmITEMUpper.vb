@@ -2,7 +2,7 @@ Public Class FrmITEMUpper
 
     Private Sub Button_ITEMUpperSure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) _
     Handles Button_ITEMUpperSure.Click
-        On Error GoTo err_Renamed
+        On Error GoTo ErrHandler
         Dim ctl As Control
         Dim I As Integer
         Dim N As Integer = 0
@@ -20,7 +20,7 @@ Public Class FrmITEMUpper
         FrmEditor.TextBox_ITEMUpper.Text = CStr(N)
         Me.Visible = False
         Exit Sub
-err_Renamed:
+ErrHandler:
         MsgBox("错误信息：" + vbCrLf + Err.Description, MsgBoxStyle.Information, "提示")
     End Sub
 
@@ -36,7 +36,7 @@ err_Renamed:
     ''' </summary>
     Private Sub FrmITEMUpper_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) _
     Handles Me.VisibleChanged
-        On Error GoTo err_Renamed
+        On Error GoTo ErrHandler
         If Me.Visible = False Then Exit Sub
         FrmITEMUpper2.Visible = False
 
@@ -82,7 +82,7 @@ err_Renamed:
             End While
         End If
         Exit Sub
-err_Renamed:
+ErrHandler:
         MsgBox("错误信息：" + vbCrLf + Err.Description, MsgBoxStyle.Information, "提示")
     End Sub
 End Class

@@ -9,15 +9,15 @@ Public Class FrmITEMUpper2
         On Error GoTo ErrHandler
         Dim enumControl As Control
         Dim number As Integer = 0
-        Dim string_Index As Integer
+        Dim bitIndex As Integer
         For Each enumControl In Me.Controls
             If TypeOf enumControl Is CheckBox Then
                 If CType(enumControl, CheckBox).Checked = True Then
                     ' The flag bit comes from the last character of the check box name: ...21
                     ' gives 1, ...22 gives 2, ...23 gives 4, so all three checked make 7. Renaming
                     ' a box changes its bit.
-                    string_Index = Microsoft.VisualBasic.Right(CType(enumControl, CheckBox).Name, 1)
-                    number += 2 ^ (string_Index - 1)
+                    bitIndex = Microsoft.VisualBasic.Right(CType(enumControl, CheckBox).Name, 1)
+                    number += 2 ^ (bitIndex - 1)
                 End If
             End If
         Next
@@ -44,15 +44,15 @@ ErrHandler:
             End If
         Next
         Dim number As Integer
-        Dim number_Index As Integer
+        Dim bitIndex As Integer
         If IsNumeric(FrmEditor.TextBox_ITEMUpper.Text) Then
             number = CInt(FrmEditor.TextBox_ITEMUpper.Text)
             ' Zero, and any value outside 1 to 7, leave every box unchecked.
             If number >= 1 And number <= 7 Then
-                number_Index = 1
+                bitIndex = 1
                 While number <> 0
                     If number Mod 2 = 1 Then
-                        Select Case number_Index
+                        Select Case bitIndex
                             Case 1
                                 CheckBox_ITEMUpper21.Checked = True
                             Case 2
@@ -62,10 +62,10 @@ ErrHandler:
                         End Select
 
                     End If
-                    ' Integer division moves to the next bit, keeping number_Index in step with
+                    ' Integer division moves to the next bit, keeping bitIndex in step with
                     ' the name suffix.
                     number \= 2
-                    number_Index += 1
+                    bitIndex += 1
                 End While
             End If
         End If

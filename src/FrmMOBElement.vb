@@ -47,7 +47,7 @@ Public Class FrmMOBElement
         Exit Sub
 
 LErr:
-        MsgBox("错误信息：" & Chr(13) & Chr(10) & Err.Description, MsgBoxStyle.Information, "提示")
+        MsgBox("错误信息：" & vbCrLf & Err.Description, MsgBoxStyle.Information, "提示")
 
     End Sub
 
@@ -61,8 +61,6 @@ LErr:
         If Not Me.Visible Then
             Exit Sub
         End If
-
-        On Error GoTo LErr
 
         ' Every button is cleared first, so an invalid code shows no selection. Confirming then
         ' writes an empty field.
@@ -132,7 +130,7 @@ LErr:
         Exit Sub
 
 LErr:
-        MsgBox("错误信息：" & Chr(13) & Chr(10) & Err.Description, MsgBoxStyle.Information, "提示")
+        MsgBox("错误信息：" & vbCrLf & Err.Description, MsgBoxStyle.Information, "提示")
 
     End Sub
 End Class
