@@ -266,16 +266,16 @@ EXIT_Button_EnableConfig_Click:
     Private Sub Button_SaveConfig_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_SaveConfig.Click
 
         On Error GoTo EXIT_Button_SaveConfig_Click
-        Dim iTemp1 As String
-        iTemp1 = My.Application.Info.DirectoryPath
+        Dim AppDir As String
+        AppDir = My.Application.Info.DirectoryPath
         ' A backslash is appended only when one is missing. A root folder such as C:\ already ends
         ' with one.
-        iTemp1 = iTemp1 & (IIf(VB.Right(iTemp1, 1) = "\", "", "\"))
+        AppDir = AppDir & (IIf(VB.Right(AppDir, 1) = "\", "", "\"))
         Dim w As System.IO.StreamWriter
         ' Config.dat is written one value per line and read back by position in LoadConfig. The
         ' order here must match that order line for line. False replaces the old file instead of
         ' appending, and Encoding.Default is the system ANSI code page used again when reading.
-        w = My.Computer.FileSystem.OpenTextFileWriter(iTemp1 & "Config.dat", False, System.Text.Encoding.Default)
+        w = My.Computer.FileSystem.OpenTextFileWriter(AppDir & "Config.dat", False, System.Text.Encoding.Default)
         If RadioAthena1.Checked = True Then
             w.WriteLine(RadioAthena1.Text)
         End If
@@ -319,14 +319,14 @@ EXIT_Button_SaveConfig_Click:
     Private Sub LoadConfig()
 
         On Error GoTo EXIT_LoadConfig
-        Dim iTemp1 As String
-        iTemp1 = My.Application.Info.DirectoryPath
-        iTemp1 = iTemp1 & (IIf(VB.Right(iTemp1, 1) = "\", "", "\"))
+        Dim AppDir As String
+        AppDir = My.Application.Info.DirectoryPath
+        AppDir = AppDir & (IIf(VB.Right(AppDir, 1) = "\", "", "\"))
         Dim r As System.IO.StreamReader
         Dim sTemp1 As String
         ' Without Config.dat, every setting keeps the value it had when the form was created.
-        If My.Computer.FileSystem.FileExists(iTemp1 & "Config.dat") = True Then
-            r = My.Computer.FileSystem.OpenTextFileReader(iTemp1 & "Config.dat", System.Text.Encoding.Default)
+        If My.Computer.FileSystem.FileExists(AppDir & "Config.dat") = True Then
+            r = My.Computer.FileSystem.OpenTextFileReader(AppDir & "Config.dat", System.Text.Encoding.Default)
             ' The first line is compared against the radio buttons' captions. Renaming a caption
             ' stops an older Config.dat from restoring that choice.
             sTemp1 = r.ReadLine()
@@ -448,83 +448,83 @@ EXIT_Button_SETPATH_Click:
             MsgBox("请先选择备份路径!", MsgBoxStyle.Information, "提示")
             Exit Sub
         End If
-        Dim iTemp1 As String
+        Dim BakDir As String
         If CheckBox_AutoMKDir.Checked = True Then
             ' DateString gives the current date as mm-dd-yyyy. Each day therefore gets its own
             ' subfolder, and later backups on the same day reuse it. This relies on the backup
             ' path already ending in a backslash.
-            iTemp1 = TextBox_BAKPath.Text & DateAndTime.DateString
-            If My.Computer.FileSystem.DirectoryExists(iTemp1) = False Then
-                My.Computer.FileSystem.CreateDirectory(iTemp1)
+            BakDir = TextBox_BAKPath.Text & DateAndTime.DateString
+            If My.Computer.FileSystem.DirectoryExists(BakDir) = False Then
+                My.Computer.FileSystem.CreateDirectory(BakDir)
             End If
-            iTemp1 = iTemp1 & "\"
+            BakDir = BakDir & "\"
         Else
-            iTemp1 = TextBox_BAKPath.Text
+            BakDir = TextBox_BAKPath.Text
         End If
         Dim sTemp1 As String
-        Dim ItemTemp1 As Integer
+        Dim Answer As Integer
         If My.Computer.FileSystem.FileExists(TextBox_ITEMDb.Text) = True Then
-            sTemp1 = iTemp1 & "item_db.txt"
-            ' 6 is the Yes result of MsgBox. Presetting it means the copy happens without asking
-            ' when overwrite warnings are off or no earlier backup exists.
-            ItemTemp1 = 6
+            sTemp1 = BakDir & "item_db.txt"
+            ' Presetting Yes means the copy happens without asking when overwrite warnings are off
+            ' or no earlier backup exists.
+            Answer = MsgBoxResult.Yes
             If CheckBox_BestrowInfo.Checked = True And My.Computer.FileSystem.FileExists(sTemp1) = True Then
-                ItemTemp1 = MsgBox(sTemp1 & "文件已经存在,是否改写对象?", MsgBoxStyle.YesNo, "提示")
+                Answer = MsgBox(sTemp1 & "文件已经存在,是否改写对象?", MsgBoxStyle.YesNo, "提示")
             End If
-            If ItemTemp1 = 6 Then
+            If Answer = MsgBoxResult.Yes Then
                 ' The final True overwrites an existing backup. By this point the user has either
                 ' agreed or was not asked.
                 My.Computer.FileSystem.CopyFile(TextBox_ITEMDb.Text, sTemp1, True)
             End If
         End If
         If My.Computer.FileSystem.FileExists(TextBox_ITEMDb2.Text) = True Then
-            sTemp1 = iTemp1 & "item_db2.txt"
-            ItemTemp1 = 6
+            sTemp1 = BakDir & "item_db2.txt"
+            Answer = MsgBoxResult.Yes
             If CheckBox_BestrowInfo.Checked = True And My.Computer.FileSystem.FileExists(sTemp1) = True Then
-                ItemTemp1 = MsgBox(sTemp1 & "文件已经存在,是否改写对象?", MsgBoxStyle.YesNo, "提示")
+                Answer = MsgBox(sTemp1 & "文件已经存在,是否改写对象?", MsgBoxStyle.YesNo, "提示")
             End If
-            If ItemTemp1 = 6 Then
+            If Answer = MsgBoxResult.Yes Then
                 My.Computer.FileSystem.CopyFile(TextBox_ITEMDb2.Text, sTemp1, True)
             End If
         End If
 
         If My.Computer.FileSystem.FileExists(TextBox_MOBDb.Text) = True Then
-            sTemp1 = iTemp1 & "mob_db.txt"
-            ItemTemp1 = 6
+            sTemp1 = BakDir & "mob_db.txt"
+            Answer = MsgBoxResult.Yes
             If CheckBox_BestrowInfo.Checked = True And My.Computer.FileSystem.FileExists(sTemp1) = True Then
-                ItemTemp1 = MsgBox(sTemp1 & "文件已经存在,是否改写对象?", MsgBoxStyle.YesNo, "提示")
+                Answer = MsgBox(sTemp1 & "文件已经存在,是否改写对象?", MsgBoxStyle.YesNo, "提示")
             End If
-            If ItemTemp1 = 6 Then
+            If Answer = MsgBoxResult.Yes Then
                 My.Computer.FileSystem.CopyFile(TextBox_MOBDb.Text, sTemp1, True)
             End If
         End If
         If My.Computer.FileSystem.FileExists(TextBox_MOBDb2.Text) = True Then
-            sTemp1 = iTemp1 & "mob_db2.txt"
-            ItemTemp1 = 6
+            sTemp1 = BakDir & "mob_db2.txt"
+            Answer = MsgBoxResult.Yes
             If CheckBox_BestrowInfo.Checked = True And My.Computer.FileSystem.FileExists(sTemp1) = True Then
-                ItemTemp1 = MsgBox(sTemp1 & "文件已经存在,是否改写对象?", MsgBoxStyle.YesNo, "提示")
+                Answer = MsgBox(sTemp1 & "文件已经存在,是否改写对象?", MsgBoxStyle.YesNo, "提示")
             End If
-            If ItemTemp1 = 6 Then
+            If Answer = MsgBoxResult.Yes Then
                 My.Computer.FileSystem.CopyFile(TextBox_MOBDb2.Text, sTemp1, True)
             End If
         End If
         If My.Computer.FileSystem.FileExists(TextBox_MOBSKDb.Text) = True Then
-            sTemp1 = iTemp1 & "mob_skill_db.txt"
-            ItemTemp1 = 6
+            sTemp1 = BakDir & "mob_skill_db.txt"
+            Answer = MsgBoxResult.Yes
             If CheckBox_BestrowInfo.Checked = True And My.Computer.FileSystem.FileExists(sTemp1) = True Then
-                ItemTemp1 = MsgBox(sTemp1 & "文件已经存在,是否改写对象?", MsgBoxStyle.YesNo, "提示")
+                Answer = MsgBox(sTemp1 & "文件已经存在,是否改写对象?", MsgBoxStyle.YesNo, "提示")
             End If
-            If ItemTemp1 = 6 Then
+            If Answer = MsgBoxResult.Yes Then
                 My.Computer.FileSystem.CopyFile(TextBox_MOBSKDb.Text, sTemp1, True)
             End If
         End If
         If My.Computer.FileSystem.FileExists(TextBox_MOBSKDb2.Text) = True Then
-            sTemp1 = iTemp1 & "mob_skill_db2.txt"
-            ItemTemp1 = 6
+            sTemp1 = BakDir & "mob_skill_db2.txt"
+            Answer = MsgBoxResult.Yes
             If CheckBox_BestrowInfo.Checked = True And My.Computer.FileSystem.FileExists(sTemp1) = True Then
-                ItemTemp1 = MsgBox(sTemp1 & "文件已经存在,是否改写对象?", MsgBoxStyle.YesNo, "提示")
+                Answer = MsgBox(sTemp1 & "文件已经存在,是否改写对象?", MsgBoxStyle.YesNo, "提示")
             End If
-            If ItemTemp1 = 6 Then
+            If Answer = MsgBoxResult.Yes Then
                 My.Computer.FileSystem.CopyFile(TextBox_MOBSKDb2.Text, sTemp1, True)
             End If
         End If
@@ -537,7 +537,7 @@ EXIT_Button_BAKNow_Click:
 
     Private Sub FrmEditor_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
 
-        Dim ItemTemp1 As Integer
+        Dim Answer As Integer
         Dim sTemp1 As String
         sTemp1 = ""
         ' Each nonzero counter adds one line to the warning. When all counters are zero, a plain
@@ -559,13 +559,12 @@ EXIT_Button_BAKNow_Click:
                 sTemp1 = sTemp1 & ("怪物分布数据已经做了" & saveMobFile & "次操作未保存," & vbNewLine)
             End If
             sTemp1 = sTemp1 & "您确定不保存就离开？"
-            ItemTemp1 = MsgBox(sTemp1, MsgBoxStyle.YesNo, "关闭程序")
+            Answer = MsgBox(sTemp1, MsgBoxStyle.YesNo, "关闭程序")
         Else
-            ItemTemp1 = MsgBox("即将关闭程序，您确定要离开？", MsgBoxStyle.YesNo, "关闭程序")
+            Answer = MsgBox("即将关闭程序，您确定要离开？", MsgBoxStyle.YesNo, "关闭程序")
         End If
-        ' MsgBox returns 7 for No and 6 for Yes. Only No cancels the close, in both the
-        ' unsaved-changes prompt and the plain prompt.
-        If ItemTemp1 = 7 Then e.Cancel = True
+        ' Only No cancels the close, in both the unsaved-changes prompt and the plain prompt.
+        If Answer = MsgBoxResult.No Then e.Cancel = True
     End Sub
 
     Private Sub FrmEditor_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
