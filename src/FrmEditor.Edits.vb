@@ -42,7 +42,7 @@ Err_:
     ''' </summary>
     Private Sub Button_ITEMModify_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_ITEMModify.Click
         On Error GoTo Err_
-        Dim Text As String, PointTemp As Integer
+        Dim ListText As String, PointTemp As Integer
         If ListBox_Item.Items.Count = 0 Then Exit Sub
         If ListBox_Item.SelectedItems.Count = 0 Then Exit Sub
 
@@ -53,23 +53,21 @@ Err_:
         PointTemp = ListBox_Item.SelectedIndex + 1
         If PointTemp > PointItem.DBSum Then
             TextBoxToMemory_Item(DBItem2, PointItem2.PointIndex(PointTemp - PointItem.DBSum))
-            Text = DBItem2(PointItem2.PointIndex(PointTemp - PointItem.DBSum)).ColString(0)
         Else
             TextBoxToMemory_Item(DBItem, PointItem.PointIndex(PointTemp))
-            Text = DBItem(PointItem.PointIndex(PointTemp)).ColString(0)
         End If
         ' Only a numeric slot value adds a "[n]" suffix to the label. A blank or non-numeric slot
         ' adds nothing.
-        Text = IIf(IsNumeric(TextBox_ITEMSlot.Text) = False, "", "[" & TextBox_ITEMSlot.Text & "]")
+        ListText = IIf(IsNumeric(TextBox_ITEMSlot.Text) = False, "", "[" & TextBox_ITEMSlot.Text & "]")
         ' The label is rebuilt from the text boxes, so it shows the edited ID and name.
-        Text = TextBox_ITEMID.Text & "|" & TextBox_ITEMJName.Text & Text
+        ListText = TextBox_ITEMID.Text & "|" & TextBox_ITEMJName.Text & ListText
 
         ' The new label is inserted before the old one and selected. The old entry, pushed down to
         ' PointTemp + 1 by the insert, is then removed. Clearing the selection first leaves only
         ' the new entry selected.
         PointTemp = ListBox_Item.SelectedIndex
         ListBox_Item.ClearSelected()
-        ListBox_Item.Items.Insert(PointTemp, Text)
+        ListBox_Item.Items.Insert(PointTemp, ListText)
         ListBox_Item.SelectedIndex = PointTemp
         ListBox_Item.Items.RemoveAt(PointTemp + 1)
         ' A nonzero SaveItemSum marks unsaved item changes. The save button resets it to 0.
@@ -80,7 +78,7 @@ Err_:
     End Sub
     Private Sub Button_MOBModify_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_MOBModify.Click
         On Error GoTo Err_
-        Dim Text As String, PointTemp As Integer
+        Dim ListText As String, PointTemp As Integer
         If ListBox_Mob.Items.Count = 0 Then Exit Sub
         If ListBox_Mob.SelectedItems.Count = 0 Then Exit Sub
 
@@ -88,18 +86,16 @@ Err_:
         ' As for items, positions above PointMob.DBSum belong to DBMob2.
         If PointTemp > PointMob.DBSum Then
             TextBoxToMemory_Mob(DBMob2, PointMob2.PointIndex(PointTemp - PointMob.DBSum))
-            Text = DBMob2(PointMob2.PointIndex(PointTemp - PointMob.DBSum)).ColString(0)
         Else
             TextBoxToMemory_Mob(DBMob, PointMob.PointIndex(PointTemp))
-            Text = DBMob(PointMob.PointIndex(PointTemp)).ColString(0)
         End If
-        Text = TextBox_MOBID.Text & "|" & TextBox_MOBKName.Text
+        ListText = TextBox_MOBID.Text & "|" & TextBox_MOBKName.Text
 
         ' The list entry is replaced in place as for items. After the insert, the old entry sits
         ' at PointTemp + 1.
         PointTemp = ListBox_Mob.SelectedIndex
         ListBox_Mob.ClearSelected()
-        ListBox_Mob.Items.Insert(PointTemp, Text)
+        ListBox_Mob.Items.Insert(PointTemp, ListText)
         ListBox_Mob.SelectedIndex = PointTemp
         ListBox_Mob.Items.RemoveAt(PointTemp + 1)
         SaveMobSum += 1
@@ -111,7 +107,7 @@ Err_:
     Private Sub Button_MOBSKModify_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_MOBSKModify.Click
         On Error GoTo Err_
 
-        Dim Text As String, PointTemp As Integer
+        Dim ListText As String, PointTemp As Integer
         If ListBox_MobSk.Items.Count = 0 Then Exit Sub
         If ListBox_MobSk.SelectedItems.Count = 0 Then Exit Sub
 
@@ -119,15 +115,13 @@ Err_:
         ' Positions above PointMobSk.DBSum belong to the secondary skill table.
         If PointTemp > PointMobSk.DBSum Then
             TextBoxToMemory_MobSk(DBMobSk2, PointMobSk2.PointIndex(PointTemp - PointMobSk.DBSum))
-            Text = DBMobSk2(PointMobSk2.PointIndex(PointTemp - PointMobSk.DBSum)).ColString(0)
         Else
             TextBoxToMemory_MobSk(DBMobSk, PointMobSk.PointIndex(PointTemp))
-            Text = DBMobSk(PointMobSk.PointIndex(PointTemp)).ColString(0)
         End If
-        Text = TextBox_MOBSKID.Text & "|" & TextBox_MOBSKinfo.Text
+        ListText = TextBox_MOBSKID.Text & "|" & TextBox_MOBSKinfo.Text
         PointTemp = ListBox_MobSk.SelectedIndex
         ListBox_MobSk.ClearSelected()
-        ListBox_MobSk.Items.Insert(PointTemp, Text)
+        ListBox_MobSk.Items.Insert(PointTemp, ListText)
         ListBox_MobSk.SelectedIndex = PointTemp
         ListBox_MobSk.Items.RemoveAt(PointTemp + 1)
         SaveMobSkSum += 1
@@ -587,11 +581,11 @@ Err_:
     ''' ID#name#. A "[nS]" suffix follows the name when column 10 is above zero. Example: ID 1201
     ''' with column 10 equal to 3 gives "1201#" followed by the name from column 2, then "[3S]#".
     ''' </summary>
-    Private Sub OutPutidnum2itemdisplaynametable(ByVal node_bool As Boolean)
+    Private Sub OutPutidnum2itemdisplaynametable(ByVal AddNameComments As Boolean)
         On Error GoTo Err_
 
         Dim DataLog As System.IO.StreamWriter
-        Dim i As Integer, j As Integer, Text As String
+        Dim i As Integer, j As Integer, SlotText As String
 
         With SaveFileDialog
             .Title = "保存"
@@ -609,15 +603,15 @@ Err_:
             If DBItem(i).RowExist = True AndAlso DBItem(i).ColLength = ItemStyle Then
                 ' Val yields 0 for a non-numeric slot value, so such rows get no suffix.
                 j = Val(DBItem(i).ColString(10))
-                Text = IIf(j > 0, "[" & j & "S]", "")
-                DataLog.WriteLine(DBItem(i).ColString(0) & "#" & DBItem(i).ColString(2) & Text & "#")
+                SlotText = IIf(j > 0, "[" & j & "S]", "")
+                DataLog.WriteLine(DBItem(i).ColString(0) & "#" & DBItem(i).ColString(2) & SlotText & "#")
             End If
         Next
         For i = 1 To DBItemEx2.DBRows
             If DBItem2(i).RowExist = True AndAlso DBItem2(i).ColLength = ItemStyle Then
                 j = Val(DBItem2(i).ColString(10))
-                Text = IIf(j > 0, "[" & j & "S]", "")
-                DataLog.WriteLine(DBItem2(i).ColString(0) & "#" & DBItem2(i).ColString(2) & Text & "#")
+                SlotText = IIf(j > 0, "[" & j & "S]", "")
+                DataLog.WriteLine(DBItem2(i).ColString(0) & "#" & DBItem2(i).ColString(2) & SlotText & "#")
             End If
         Next
 

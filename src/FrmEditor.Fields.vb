@@ -3,8 +3,6 @@ Imports System.Windows.Forms
 Partial Public Class FrmEditor
     Inherits System.Windows.Forms.Form
 
-    'Windows Form 디자이너에 필요합니다.
-
     Dim PointMobFile As Integer = -1
     Dim PointDesc As Integer = 0
     Dim SaveDesc As Integer = 0

@@ -4,7 +4,7 @@ Partial Public Class FrmEditor
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub OutPutitemparamtable(ByVal node_bool As Boolean)
+    Private Sub OutPutitemparamtable(ByVal AddNameComments As Boolean)
 
         On Error GoTo err_handle
 
@@ -34,7 +34,7 @@ Partial Public Class FrmEditor
                 ' "//name" line. For example: "501#", "0#0#", "//name".
                 Out1.WriteLine(DBItem(Ti).ColString(0) & "#")
                 Out1.WriteLine(buffer & "#" & buffer18 & "#")
-                If node_bool = True Then
+                If AddNameComments = True Then
                     Out1.WriteLine("//" & DBItem(Ti).ColString(2))
                 End If
             End If
@@ -50,7 +50,7 @@ Partial Public Class FrmEditor
 
                 Out1.WriteLine(DBItem2(Ti).ColString(0) & "#")
                 Out1.WriteLine(buffer & "#" & buffer18 & "#")
-                If node_bool = True Then
+                If AddNameComments = True Then
                     Out1.WriteLine("//" & DBItem2(Ti).ColString(2))
                 End If
             End If
@@ -63,7 +63,7 @@ err_handle:
         MsgBox(Err.Description, MsgBoxStyle.Exclamation, "提示")
     End Sub
 
-    Private Sub OutPutitemslotcounttable(ByVal node_bool As Boolean)
+    Private Sub OutPutitemslotcounttable(ByVal AddNameComments As Boolean)
 
         On Error GoTo err_handle
 
@@ -85,7 +85,7 @@ err_handle:
                 buffer = IIf(Len(buffer) = 0, 0, buffer)
                 ' Unlike the other tables, the ID and the slot count share one line: "ID#count#".
                 Out1.WriteLine(DBItem(Ti).ColString(0) & "#" & buffer & "#")
-                If node_bool = True Then
+                If AddNameComments = True Then
                     Out1.WriteLine("//" & DBItem(Ti).ColString(2))
                 End If
             End If
@@ -98,7 +98,7 @@ err_handle:
                 buffer = DBItem2(Ti).ColString(10)
                 buffer = IIf(Len(buffer) = 0, 0, buffer)
                 Out1.WriteLine(DBItem2(Ti).ColString(0) & "#" & buffer & "#")
-                If node_bool = True Then
+                If AddNameComments = True Then
                     Out1.WriteLine("//" & DBItem2(Ti).ColString(2))
                 End If
             End If
@@ -112,7 +112,7 @@ err_handle:
         If Out1 IsNot Nothing Then Out1.Dispose()
     End Sub
 
-    Private Sub OutPutitemslottable(ByVal node_bool As Boolean)
+    Private Sub OutPutitemslottable(ByVal AddNameComments As Boolean)
 
         On Error GoTo err_handle
 
@@ -136,7 +136,7 @@ err_handle:
                 buffer = IIf(Len(buffer) = 0, 0, buffer)
                 Out1.WriteLine(DBItem(Ti).ColString(0) & "#")
                 Out1.WriteLine(buffer & "#")
-                If node_bool = True Then
+                If AddNameComments = True Then
                     Out1.WriteLine("//" & DBItem(Ti).ColString(2))
                 End If
             End If
@@ -149,7 +149,7 @@ err_handle:
                 buffer = IIf(Len(buffer) = 0, 0, buffer)
                 Out1.WriteLine(DBItem2(Ti).ColString(0) & "#")
                 Out1.WriteLine(buffer & "#")
-                If node_bool = True Then
+                If AddNameComments = True Then
                     Out1.WriteLine("//" & DBItem2(Ti).ColString(2))
                 End If
             End If
@@ -165,19 +165,19 @@ err_handle:
     Private Sub Button_OutputITEMDATA_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_OutputITEMDATA.Click
         On Error Resume Next
 
-        Dim bool As Boolean
+        Dim AddNameComments As Boolean
 
         ' One answer sets the name comments for all four exports. Each export opens its own save
         ' dialog, so cancelling one skips only that file.
-        bool = IIf(MsgBox("是否添加中文名称注释？", MsgBoxStyle.YesNo, "提示") = MsgBoxResult.Yes, True, False)
+        AddNameComments = MsgBox("是否添加中文名称注释？", MsgBoxStyle.YesNo, "提示") = MsgBoxResult.Yes
         'output idnum2itemdisplaynametable
-        OutPutidnum2itemdisplaynametable(bool)
+        OutPutidnum2itemdisplaynametable(AddNameComments)
         'output itemparamtable
-        OutPutitemparamtable(bool)
+        OutPutitemparamtable(AddNameComments)
         'output itemslotcounttable
-        OutPutitemslotcounttable(bool)
+        OutPutitemslotcounttable(AddNameComments)
         'output itemslottable
-        OutPutitemslottable(bool)
+        OutPutitemslottable(AddNameComments)
     End Sub
 
     Private Sub Button_Inputidnum2itemdesctable_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_Inputidnum2itemdesctable.Click
@@ -219,7 +219,6 @@ err_handle:
 
     Private Sub Button_Outputidnum2itemdesctable_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button_Outputidnum2itemdesctable.Click
         On Error GoTo err_handle
-        Dim Out1 As StreamWriter
 
         With SaveFileDialog
             .Title = "导出"
@@ -234,7 +233,6 @@ err_handle:
         Exit Sub
 err_handle:
         MsgBox("错误信息：" & vbCrLf & Err.Description, MsgBoxStyle.Information, "提示")
-        If Out1 IsNot Nothing Then Out1.Dispose()
     End Sub
 
     Private Sub Button_SCHEmptyDesc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_SCHEmptyDesc.Click

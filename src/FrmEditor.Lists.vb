@@ -55,7 +55,7 @@ Partial Public Class FrmEditor
         Button_ITEM_Click(Button_MOB, e)
         Exit Sub
 errh:     '发生错误时执行的动作
-        MsgBox("错误信息：" & Chr(13) & Chr(10) & Err.Description, vbInformation, "提示")
+        MsgBox("错误信息：" & vbCrLf & Err.Description, vbInformation, "提示")
     End Sub
 
     Private Sub ListBox_Item_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox_Item.SelectedIndexChanged
@@ -96,7 +96,7 @@ errh:     '发生错误时执行的动作
         Exit Sub
 
 errh:     '发生错误时执行的动作
-        MsgBox("错误信息：" & Chr(13) & Chr(10) & Err.Description, vbInformation, "提示")
+        MsgBox("错误信息：" & vbCrLf & Err.Description, vbInformation, "提示")
     End Sub
 
     Private Sub ListBox_Mob_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListBox_Mob.MouseDoubleClick
@@ -145,7 +145,7 @@ errh:     '发生错误时执行的动作
         End If
         Exit Sub
 errh:     '发生错误时执行的动作
-        MsgBox("错误信息：" & Chr(13) & Chr(10) & Err.Description, vbInformation, "提示")
+        MsgBox("错误信息：" & vbCrLf & Err.Description, vbInformation, "提示")
     End Sub
 
     Private Sub ListBox_MobSk_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ListBox_MobSk.SelectedIndexChanged
@@ -163,7 +163,7 @@ errh:     '发生错误时执行的动作
         End If
         Exit Sub
 errh:     '发生错误时执行的动作
-        MsgBox("错误信息：" & Chr(13) & Chr(10) & Err.Description, vbInformation, "提示")
+        MsgBox("错误信息：" & vbCrLf & Err.Description, vbInformation, "提示")
     End Sub
 
 
@@ -303,15 +303,15 @@ errh:     '发生错误时执行的动作
         ' The selection is cleared first, so nothing stays selected when no monster matches.
         ListBox_Mob.ClearSelected()
         Button_ITEM_Click(Button_MOB, e)  '跳转到魔物数据库
-        Dim i, POinttmp As Integer
+        Dim i, MobRow As Integer
 
         Dim TMPIndex As Integer = ListBox_ItemDrop.SelectedIndex + 1
         ' ListBox_ItemDrop holds the mob_db drops first, then the mob_db2 drops. This matches the
         ' order of the two ViewDropList calls.
         If TMPIndex > PointItemDrop.DBSum Then
-            POinttmp = PointItemDrop2.PointIndex(TMPIndex - PointItemDrop.DBSum)
+            MobRow = PointItemDrop2.PointIndex(TMPIndex - PointItemDrop.DBSum)
             For i = 1 To PointMob2.DBSum
-                If PointMob2.PointIndex(i) = POinttmp Then
+                If PointMob2.PointIndex(i) = MobRow Then
                     ' This converts the 1-based mob_db2 match back to a list index after the
                     ' mob_db entries.
                     ListBox_Mob.SelectedIndex = i + PointMob.DBSum - 1
@@ -320,9 +320,9 @@ errh:     '发生错误时执行的动作
                 End If
             Next
         Else
-            POinttmp = PointItemDrop.PointIndex(TMPIndex)
+            MobRow = PointItemDrop.PointIndex(TMPIndex)
             For i = 1 To PointMob.DBSum
-                If PointMob.PointIndex(i) = POinttmp Then
+                If PointMob.PointIndex(i) = MobRow Then
                     ListBox_Mob.SelectedIndex = i - 1
                     ListBox_Mob.TopIndex = ListBox_Mob.SelectedIndex
                     Exit For
@@ -425,8 +425,7 @@ errh:     '发生错误时执行的动作
         PointDB.DBSum = 0
         ReDim PointDB.PointIndex(PointDB.DBSum)
         Dim i, intTmp As Integer
-        Dim strObjName As String
-        Dim TMPItemId As String
+        Dim SlotText As String
         Dim KeyName As String
 
         ' The first two characters of the filter choice give the column number, for example "03…"
@@ -443,8 +442,8 @@ errh:     '发生错误时执行的动作
                     ' from ItemStyle are skipped.
                     If DBObjName(i).RowExist = True AndAlso DBObjName(i).ColLength = ItemStyle AndAlso InStr(UCase(DBObjName(i).ColString(0) & DBObjName(i).ColString(1) & DBObjName(i).ColString(2)), KeyName) > 0 Then
 
-                        TMPItemId = IIf(IsNumeric(DBObjName(i).ColString(10)) = False, "", "[" & DBObjName(i).ColString(10) & "]")
-                        ListBox_Item.Items.Add(DBObjName(i).ColString(0) & "|" & DBObjName(i).ColString(2) & TMPItemId)
+                        SlotText = IIf(IsNumeric(DBObjName(i).ColString(10)) = False, "", "[" & DBObjName(i).ColString(10) & "]")
+                        ListBox_Item.Items.Add(DBObjName(i).ColString(0) & "|" & DBObjName(i).ColString(2) & SlotText)
                         PointDB.DBSum += 1
                         ReDim Preserve PointDB.PointIndex(PointDB.DBSum)
                         PointDB.PointIndex(PointDB.DBSum) = i
@@ -454,8 +453,8 @@ errh:     '发生错误时执行的动作
             Case 3, 18 To 21
                 For i = 1 To DBObjEx.DBRows
                     If DBObjName(i).RowExist = True AndAlso DBObjName(i).ColLength = ItemStyle AndAlso InStr(UCase(DBObjName(i).ColString(SchFilter)), KeyName) > 0 Then
-                        TMPItemId = IIf(IsNumeric(DBObjName(i).ColString(10)) = False, "", "[" & DBObjName(i).ColString(10) & "]")
-                        ListBox_Item.Items.Add(DBObjName(i).ColString(0) & "|" & DBObjName(i).ColString(2) & TMPItemId)
+                        SlotText = IIf(IsNumeric(DBObjName(i).ColString(10)) = False, "", "[" & DBObjName(i).ColString(10) & "]")
+                        ListBox_Item.Items.Add(DBObjName(i).ColString(0) & "|" & DBObjName(i).ColString(2) & SlotText)
                         PointDB.DBSum += 1
                         ReDim Preserve PointDB.PointIndex(PointDB.DBSum)
                         PointDB.PointIndex(PointDB.DBSum) = i
@@ -470,8 +469,8 @@ errh:     '发生错误时执行的动作
                         ' an error and ends the whole search at that row.
                         intTmp = CLng(DBObjName(i).ColString(SchFilter)) And CLng(KeyName)
                         If intTmp = KeyName Then
-                            TMPItemId = IIf(IsNumeric(DBObjName(i).ColString(10)) = False, "", "[" & DBObjName(i).ColString(10) & "]")
-                            ListBox_Item.Items.Add(DBObjName(i).ColString(0) & "|" & DBObjName(i).ColString(2) & TMPItemId)
+                            SlotText = IIf(IsNumeric(DBObjName(i).ColString(10)) = False, "", "[" & DBObjName(i).ColString(10) & "]")
+                            ListBox_Item.Items.Add(DBObjName(i).ColString(0) & "|" & DBObjName(i).ColString(2) & SlotText)
                             PointDB.DBSum += 1
                             ReDim Preserve PointDB.PointIndex(PointDB.DBSum)
                             PointDB.PointIndex(PointDB.DBSum) = i
@@ -483,7 +482,7 @@ errh:     '发生错误时执行的动作
 errh:     '发生错误时执行的动作
         ' The failing row's raw text is shown so the bad data can be found. The rows added before
         ' the failure stay in the list.
-        MsgBox(Err.Description & Chr(13) & Chr(10) & "错误内容：" & DBObjName(i).RowString, vbExclamation, "提示")
+        MsgBox(Err.Description & vbCrLf & "错误内容：" & DBObjName(i).RowString, vbExclamation, "提示")
     End Sub
 
 End Class

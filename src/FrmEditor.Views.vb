@@ -283,7 +283,7 @@ ErrorHandle:
 	Private Sub ViewItemList(ByRef DBObjName() As DBName, ByRef DBObjEx As DBExtend, ByRef PointDB As DBPoint)
 		On Error GoTo ErrorHandle
 		Dim Index As Integer
-        Dim Tempstr As String
+        Dim SlotText As String
 
         PointDB.PointIndex = Nothing
 
@@ -298,11 +298,11 @@ ErrorHandle:
                             ' example, ID "X", name "Y" and column 10 "3" give "X|Y[3]", while
                             ' empty text gives "X|Y".
                             If IsNumeric(DBObjName(Index).ColString(10)) Then 'num<ItemSlot>
-                                Tempstr = "[" & DBObjName(Index).ColString(10) & "]"
+                                SlotText = "[" & DBObjName(Index).ColString(10) & "]"
                             Else
-                                Tempstr = ""
+                                SlotText = ""
                             End If
-                            ListBox_Item.Items.Add(DBObjName(Index).ColString(0) & "|" & DBObjName(Index).ColString(2) & Tempstr)
+                            ListBox_Item.Items.Add(DBObjName(Index).ColString(0) & "|" & DBObjName(Index).ColString(2) & SlotText)
                             PointDB.DBSum = PointDB.DBSum + 1
                             ReDim Preserve PointDB.PointIndex(PointDB.DBSum)
                             PointDB.PointIndex(PointDB.DBSum) = Index
