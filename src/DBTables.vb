@@ -3,9 +3,9 @@ Imports System.IO
 ''' <summary>
 ''' Row arrays are 1-based; the loaders leave slot 0 empty.
 ''' </summary>
-Module Module1
+Module DBTables
     '定义外部变量
-    '怪物列表标识符
+    '道具列表标识符
     Public ItemStyle As Integer
     '怪物列表标识符
     Public MobStyle As Integer
@@ -169,7 +169,7 @@ err1:
     Public Sub DBDecode(ByRef DBObjName() As DBName, ByRef DBObjEx As DBExtend, ByVal DBStyle As Integer)
         On Error GoTo err1
         Dim CharStr As String
-        Dim CommaStr As Integer
+        Dim LineLength As Integer
         Dim I As Integer
         Dim J As Integer
         Dim SubstrCount As Integer
@@ -189,8 +189,8 @@ err1:
                     SubstrCount = 1
                 ElseIf SubstrCount = 1 Then
                     '如果存在文字，反向标识
-                    CommaStr = Len(DBObjName(I).RowString)
-                    If CommaStr > 0 Then
+                    LineLength = Len(DBObjName(I).RowString)
+                    If LineLength > 0 Then
                         '如果这行长度大于0，进行地址截取
                         SubstrCount = 0
                     End If
@@ -213,7 +213,7 @@ err1:
             DBObjName(I).ColLength = 0
             ReDim DBObjName(I).ColString(DBObjName(I).ColLength)
             '重新变量 ':J'，这次是列循环
-            For J = 1 To CommaStr
+            For J = 1 To LineLength
                 '截取当前行，计算并指定截取点
                 CharStr = Mid(DBObjName(I).RowString, J, 1)
                 ' SubstrCount is reused as brace depth from 0, so '1,{2,3},4' splits into '1',
@@ -252,7 +252,7 @@ err1:
         MsgBox(Err.Description & vbCrLf & "错误内容：" & DBObjName(I).RowString, MsgBoxStyle.Exclamation, "提示")
     End Sub
     '普通数据表文件 储存确认处理
-    Public Sub DBEncrypt(ByRef DBObjName() As DBName, ByRef DBObjEx As DBExtend, ByVal DBStyle As Integer)
+    Public Sub DBEncode(ByRef DBObjName() As DBName, ByRef DBObjEx As DBExtend, ByVal DBStyle As Integer)
         On Error GoTo err1
         Dim TempStr As String
         Dim I As Integer
@@ -291,7 +291,7 @@ err1:
             Exit Sub
         End If
         ' Must run first, as only RowString is written.
-        DBEncrypt(DBObjName, DBObjEx, DBStyle)
+        DBEncode(DBObjName, DBObjEx, DBStyle)
         Dim writer As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(DBObjEx.DBPath, False, System.Text.Encoding.Default)
         For I = 1 To DBObjEx.DBRows
             If DBObjName(I).RowExist = False Then
